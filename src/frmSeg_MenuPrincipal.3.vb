@@ -1,0 +1,4 @@
+Partial Public Class frmSeg_MenuPrincipal
+    Inherits System.Windows.Forms.Form
+
+End Class

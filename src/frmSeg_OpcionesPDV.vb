@@ -1,0 +1,153 @@
+Public Class frmSeg_OpcionesPDV
+    Dim claExhibeLogo As New claseExhibeLogo
+    Dim bolExisteRegistro, bolError As Boolean
+    Dim Respuesta As Object
+    Dim intI, intAno, intSistema, intMensaje As Integer
+    Dim strVectorAnos, strAnos, strTemporal, strSistema, strUsuarioSistema, strVectorOpciones, strOpciones, strNombre, strDatos As String
+    Dim intJ As Integer, intMaxOpc As Integer = 64
+    ''' <summary>
+    ''' Slot 0 is left empty so index n, chk(n) and character n of the 1-based vector all match.
+    ''' </summary>
+    Dim ctrlChk(64) As CheckBox
+
+    Private Sub frmSeg_OpcionesANV_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        strSistema = "45"
+        strUsuarioSistema = modClaveUsuario + strSistema
+        ' Pads the vector to 200 characters with zeros. For example, "101" becomes "101" plus 197
+        ' zeros. If the trimmed value is longer than 200, StrDup gets a negative count and throws.
+        strVectorOpciones = modOpciones + StrDup(200 - Len(modOpciones.Trim), "0")
+        If strVectorOpciones = "" Then
+            strVectorOpciones = StrDup(200, "0")
+        End If
+        ' Must run before Exhibe_chkOpciones, because until then every ctrlChk entry is Nothing.
+        Crea_controles()
+        Exhibe_chkOpciones()
+        sbaPrincipal.Panels(0).Text = modClaveLicencia
+        sbaPrincipal.Panels(1).Text = modNombreEmpresa
+        sbaPrincipal.Panels(2).Text = modClaveUsuarioAcceso
+        sbaPrincipal.Panels(3).Text = modNombreUsuarioAcceso
+        sbaPrincipal.Panels(4).Text = modSvrSql
+        sbaPrincipal.Panels(5).Text = mLicpc
+        'Redimensionando forma
+        Dim Tam As New claseResizeForm
+        Tam.ResizeForm(Me, mWidht, mHeight)
+
+        Me.CenterToScreen()
+        Dim Logo As New claseLogoSierra
+        Logo.clase_ExhibeLogo()
+        ' A missing logo or icon is ignored so the form still opens.
+        Try
+            PicLogo.Image = Logo.clase_picLogo1c
+        Catch ex As Exception
+        End Try
+        Try
+            Me.Icon = Logo.clase_icon
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Cargar_VectorOpciones()
+        For intJ = 1 To intMaxOpc
+            If ctrlChk(intJ).Checked Then
+                ' The Mid statement overwrites one character in place, so the length stays 200.
+                ' Only positions 1 to 64 are touched, and the rest keep their loaded values.
+                Mid(strVectorOpciones, intJ, 1) = "1"
+            Else
+                Mid(strVectorOpciones, intJ, 1) = "0"
+            End If
+        Next
+    End Sub
+
+    Private Sub Exhibe_chkOpciones()
+        For intJ = 1 To intMaxOpc
+            ' Any character other than "1", including a space, shows as unchecked.
+            If Mid(strVectorOpciones, intJ, 1) = "1" Then
+                ctrlChk(intJ).Checked = True
+            Else
+                ctrlChk(intJ).Checked = False
+            End If
+        Next
+    End Sub
+
+    Private Sub Crea_controles()
+        ctrlChk(1) = chk01
+        ctrlChk(2) = chk02
+        ctrlChk(3) = chk03
+        ctrlChk(4) = chk04
+        ctrlChk(5) = chk05
+        ctrlChk(6) = chk06
+        ctrlChk(7) = chk07
+        ctrlChk(8) = chk08
+        ctrlChk(9) = chk09
+        ctrlChk(10) = chk10
+        ctrlChk(11) = chk11
+        ctrlChk(12) = chk12
+        ctrlChk(13) = chk13
+        ctrlChk(14) = chk14
+        ctrlChk(15) = chk15
+        ctrlChk(16) = chk16
+        ctrlChk(17) = chk17
+        ctrlChk(18) = chk18
+        ctrlChk(19) = chk19
+        ctrlChk(20) = chk20
+        ctrlChk(21) = chk21
+        ctrlChk(22) = chk22
+        ctrlChk(23) = chk23
+        ctrlChk(24) = chk24
+        ctrlChk(25) = chk25
+        ctrlChk(26) = chk26
+        ctrlChk(27) = chk27
+        ctrlChk(28) = chk28
+        ctrlChk(29) = chk29
+        ctrlChk(30) = chk30
+        ctrlChk(31) = chk31
+        ctrlChk(32) = chk32
+        ctrlChk(33) = chk33
+        ctrlChk(34) = chk34
+        ctrlChk(35) = chk35
+        ctrlChk(36) = chk36
+        ctrlChk(37) = chk37
+        ctrlChk(38) = chk38
+        ctrlChk(39) = chk39
+        ctrlChk(40) = chk40
+        ctrlChk(41) = chk41
+        ctrlChk(42) = chk42
+        ctrlChk(43) = chk43
+        ctrlChk(44) = chk44
+        ctrlChk(45) = chk45
+        ctrlChk(46) = chk46
+        ctrlChk(47) = chk47
+        ctrlChk(48) = chk48
+        ctrlChk(49) = chk49
+        ctrlChk(50) = chk50
+        ctrlChk(51) = chk51
+        ctrlChk(52) = chk52
+        ctrlChk(53) = chk53
+        ctrlChk(54) = chk54
+        ctrlChk(55) = chk55
+        ctrlChk(56) = chk56
+        ctrlChk(57) = chk57
+        ctrlChk(58) = chk58
+        ctrlChk(59) = chk59
+        ctrlChk(60) = chk60
+        ctrlChk(61) = chk61
+        ctrlChk(62) = chk62
+        ctrlChk(63) = chk63
+        ctrlChk(64) = chk64
+    End Sub
+
+    Private Sub AutorizaToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutorizaToolStripButton.Click
+        ' This only checks the boxes. Nothing is stored until Guardar is pressed.
+        For intJ = 1 To intMaxOpc
+            ctrlChk(intJ).Checked = True
+        Next
+    End Sub
+
+    Private Sub GuardarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuardarToolStripButton.Click
+        Call Cargar_VectorOpciones()
+        ' The whole 200-character vector is handed back, including the untouched positions past
+        ' 64.
+        modOpciones = strVectorOpciones
+        Me.Close()
+    End Sub
+End Class

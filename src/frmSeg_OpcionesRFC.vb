@@ -1,0 +1,126 @@
+Public Class frmSeg_OpcionesRFC
+    Dim claExhibeLogo As New claseExhibeLogo
+    Dim bolExisteRegistro, bolError As Boolean
+    Dim Respuesta As Object
+    Dim intI, intAno, intSistema, intMensaje As Integer
+    Dim strVectorAnos, strAnos, strTemporal, strSistema, strUsuarioSistema As String
+    Dim strVectorOpciones As String
+    Dim strOpciones, strNombre, strDatos As String
+    Dim intJ As Integer
+    Dim intMaxOpc As Integer = 29
+    ''' <summary>
+    ''' Index 0 is never used, so entry N, chkNN and character N of the flag string all refer to the
+    ''' same option.
+    ''' </summary>
+    Dim ctrlChk(29) As CheckBox
+
+    Private Sub frmSeg_OpcionesRFC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        strSistema = "20"
+        strUsuarioSistema = modClaveUsuario + strSistema
+        ' Pads the flags to 200 characters with "0", so every position Mid reads or writes exists.
+        ' For example, 29 stored flags get 171 zeros added.
+        strVectorOpciones = modOpciones + StrDup(200 - Len(modOpciones.Trim), "0")
+        If strVectorOpciones = "" Then
+            strVectorOpciones = StrDup(200, "0")
+        End If
+        ' Must run before Exhibe_chkOpciones, which would otherwise hit empty array entries.
+        Crea_controles()
+        Exhibe_chkOpciones()
+
+        sbaPrincipal.Panels(0).Text = modClaveLicencia
+        sbaPrincipal.Panels(1).Text = modNombreEmpresa
+        sbaPrincipal.Panels(2).Text = modClaveUsuarioAcceso
+        sbaPrincipal.Panels(3).Text = modNombreUsuarioAcceso
+        sbaPrincipal.Panels(4).Text = modSvrSql
+        sbaPrincipal.Panels(5).Text = mLicpc
+
+
+        Dim ResizeForm As New claseResizeForm
+        ResizeForm.ResizeForm(Me, mWidht, mHeight)
+        Me.CenterToScreen()
+
+        Dim c As New claseLogoSierra
+        c.clase_ExhibeLogo()
+        Try
+            PicLogo.Image = c.clase_picLogo1c
+        Catch exc As Exception
+        End Try
+        Try
+            Me.Icon = c.clase_icon
+        Catch exc As Exception
+        End Try
+
+    End Sub
+    ''' <summary>
+    ''' Overwrites only characters 1 to 29; any flags after them are kept as loaded.
+    ''' </summary>
+    Private Sub Cargar_VectorOpciones()
+        For intJ = 1 To intMaxOpc
+            If ctrlChk(intJ).Checked = True Then
+                Mid(strVectorOpciones, intJ, 1) = "1"
+            Else
+                Mid(strVectorOpciones, intJ, 1) = "0"
+            End If
+        Next
+    End Sub
+    Private Sub Exhibe_chkOpciones()
+        For intJ = 1 To intMaxOpc
+            ' Any character other than "1", including padding, shows as unchecked.
+            If Mid(strVectorOpciones, intJ, 1) = "1" Then
+                ctrlChk(intJ).Checked = True
+            Else
+                ctrlChk(intJ).Checked = False
+            End If
+        Next
+    End Sub
+    Private Sub Crea_controles()
+        ctrlChk(1) = chk01
+        ctrlChk(2) = chk02
+        ctrlChk(3) = chk03
+        ctrlChk(4) = chk04
+        ctrlChk(5) = chk05
+        ctrlChk(6) = chk06
+        ctrlChk(7) = chk07
+        ctrlChk(8) = chk08
+        ctrlChk(9) = chk09
+        ctrlChk(10) = chk10
+        ctrlChk(11) = chk11
+        ctrlChk(12) = chk12
+        ctrlChk(13) = chk13
+        ctrlChk(14) = chk14
+        ctrlChk(15) = chk15
+        ctrlChk(16) = chk16
+        ctrlChk(17) = chk17
+        ctrlChk(18) = chk18
+        ctrlChk(19) = chk19
+        ctrlChk(20) = chk20
+        ctrlChk(21) = chk21
+        ctrlChk(22) = chk22
+        ctrlChk(23) = chk23
+        ctrlChk(24) = chk24
+        ctrlChk(25) = chk25
+        ctrlChk(26) = chk26
+        ctrlChk(27) = chk27
+        ctrlChk(28) = chk28
+        ctrlChk(29) = chk29
+    End Sub
+    ''' <summary>
+    ''' Only ticks the boxes; nothing is kept until Guardar.
+    ''' </summary>
+    Private Sub AutorizaToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutorizaToolStripButton.Click
+        For intJ = 1 To intMaxOpc
+            ctrlChk(intJ).Checked = True
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Results go back only through modOpciones; closing the form any other way leaves it
+    ''' unchanged.
+    ''' </summary>
+    Private Sub GuardarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuardarToolStripButton.Click
+        Cargar_VectorOpciones()
+        modOpciones = strVectorOpciones
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,118 @@
+Public Class frmSeg_OpcionesVEN
+    Inherits System.Windows.Forms.Form
+    Dim claExhibeLogo As New claseExhibeLogo
+    Dim bolExisteRegistro As Boolean
+    Dim bolError As Boolean
+    Dim Respuesta
+    Dim intI, intAno, intSistema, intMensaje As Integer
+    Dim strVectorAnos, strAnos, strTemporal As String
+    Dim strSistema As String
+    Dim strUsuarioSistema As String
+    Dim strVectorOpciones As String
+    Dim strOpciones As String
+    Dim strNombre As String
+    Dim strDatos As String
+    Dim intJ As Integer
+    Dim intMaxOpc As Integer = 27
+    ''' <summary>
+    ''' Slot 0 stays unused so that flag position J and chkJ share the index J.
+    ''' </summary>
+    Dim ctrlChk(intMaxOpc) As CheckBox
+
+    Private Sub frmSeg_OpcionesCer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        strSistema = "38"
+        strUsuarioSistema = modClaveUsuario & strSistema
+        ' Pads the flags to 200 characters so each position from 1 to 27 exists. StrDup throws if
+        ' the trimmed string is over 200 characters.
+        strVectorOpciones = modOpciones & StrDup(200 - Len(modOpciones.Trim), "0")
+        If strVectorOpciones = "" Then strVectorOpciones = StrDup(200, "0")
+
+        ' Must run before Exhibe_chkOpciones, which reads the array and would hit empty slots.
+        Crea_controles()
+        Exhibe_chkOpciones()
+
+        sbaPrincipal.Panels(0).Text = modClaveLicencia
+        sbaPrincipal.Panels(1).Text = modNombreEmpresa
+        sbaPrincipal.Panels(2).Text = modClaveUsuarioAcceso
+        sbaPrincipal.Panels(3).Text = modNombreUsuarioAcceso
+        sbaPrincipal.Panels(4).Text = modSvrSql
+        sbaPrincipal.Panels(5).Text = mLicpc
+
+        Dim clase_ResizeForm As New claseResizeForm
+        clase_ResizeForm.ResizeForm(Me, mWidht, mHeight)
+        Me.CenterToScreen()
+
+        Dim clase_LogoSierra As New claseLogoSierra
+        clase_LogoSierra.clase_ExhibeLogo()
+        Try
+            PicLogo.Image = clase_LogoSierra.clase_picLogo1c
+        Catch ex As Exception
+        End Try
+        Try
+            Me.Icon = clase_LogoSierra.clase_icon
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub Cargar_VectorOpciones()
+        For intJ = 1 To intMaxOpc
+            If ctrlChk(intJ).Checked Then
+                ' Mid overwrites in place, so positions after intMaxOpc keep their loaded values.
+                Mid(strVectorOpciones, intJ, 1) = "1"
+            Else
+                Mid(strVectorOpciones, intJ, 1) = "0"
+            End If
+        Next
+    End Sub
+    Private Sub Exhibe_chkOpciones()
+        For intJ = 1 To intMaxOpc
+            ' Any character other than "1" shows the option unchecked.
+            If Mid(strVectorOpciones, intJ, 1) = "1" Then
+                ctrlChk(intJ).Checked = True
+            Else
+                ctrlChk(intJ).Checked = False
+            End If
+        Next
+    End Sub
+    Private Sub Crea_controles()
+        ctrlChk(1) = chk01
+        ctrlChk(2) = chk02
+        ctrlChk(3) = chk03
+        ctrlChk(4) = chk04
+        ctrlChk(5) = chk05
+        ctrlChk(6) = chk06
+        ctrlChk(7) = chk07
+        ctrlChk(8) = chk08
+        ctrlChk(9) = chk09
+        ctrlChk(10) = chk10
+        ctrlChk(11) = chk11
+        ctrlChk(12) = chk12
+        ctrlChk(13) = chk13
+        ctrlChk(14) = chk14
+        ctrlChk(15) = chk15
+        ctrlChk(16) = chk16
+        ctrlChk(17) = chk17
+        ctrlChk(18) = chk18
+        ctrlChk(19) = chk19
+        ctrlChk(20) = chk20
+        ctrlChk(21) = chk21
+        ctrlChk(22) = chk22
+        ctrlChk(23) = chk23
+        ctrlChk(24) = chk24
+        ctrlChk(25) = chk25
+        ctrlChk(26) = chk26
+        ctrlChk(27) = chk27
+    End Sub
+    Private Sub AutorizaToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutorizaToolStripButton.Click
+        ' Only ticks the boxes. Nothing is stored until Guardar.
+        For intJ = 1 To intMaxOpc
+            ctrlChk(intJ).Checked = True
+        Next
+    End Sub
+    Private Sub GuardarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuardarToolStripButton.Click
+        Call Cargar_VectorOpciones()
+        ' Saving only hands the string back through modOpciones. Closing without Guardar discards
+        ' the changes.
+        modOpciones = strVectorOpciones
+        Me.Close()
+    End Sub
+End Class
