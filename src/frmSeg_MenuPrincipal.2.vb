@@ -16,5 +16,10 @@ Partial Public Class frmSeg_MenuPrincipal
 
 #End Region
 
+    Private Sub Proceso_cancelar()
+    End Sub
+
+    Private Sub Proceso_borrar()
+    End Sub
 
 End Class

@@ -1,6 +1,7 @@
 Option Strict Off
 Option Explicit On
 Imports System.Management
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmSeg_MenuPrincipal
 	Inherits System.Windows.Forms.Form
 #Region "DECLARACION DE VARIABLES"
@@ -197,18 +198,12 @@ Partial Public Class frmSeg_MenuPrincipal
 	Dim frmConsultarSeguridad As frmSeg_ConsultarSeguridad
 	Dim frmConsultarUsuarios As frmSeg_ConsultarUsuarios
 	Dim frmMsgConecSql As frmSeg_MsgConecSql
-	Dim frmfin As frmSeg_Fin
 
 	''' <summary>
 	''' A Process object keeps a handle to the started process until it is disposed.
 	''' </summary>
 	Private proProc As System.Diagnostics.Process
-    Private claLicMacAdr As claseMacAdr
-	Private claLicMacAdrVista As claseMacAdrVista
     Private claExhibeLogo As claseExhibeLogo
-    Private claLeerSSkey As claseLeerSSkey
-    Private claLicsServidor As claseLicsServidor
-    Private InstalaLicencia As claseInstalaLicencia
 
 	Private windir As String
 #End Region
@@ -242,11 +237,7 @@ Partial Public Class frmSeg_MenuPrincipal
 
 	Private strVectorAnos As String
 
-	'Clases para aplicar el registro de las licencias cuando se actualizan the the dat
-	Private ActualizaSsDat As dllActualizaSsDat.claActSsDat
-	Private ActualizaSskey As dllActualizaSsKey.claActSsKey
 
-	Private InstServSierra As dllInstServSierra.claInstServSierra
 
 	Dim dapOpciones As SqlClient.SqlDataAdapter
 	Dim dasOpciones As DataSet
@@ -345,12 +336,6 @@ Partial Public Class frmSeg_MenuPrincipal
     Dim strClaveSupervisor As String
     Dim strNombreSupervisor As String
     Dim strManual As String
-    ''' <summary>
-    ''' This holds a RegistroLicencia, not a String, whatever the prefix says. The same applies to
-    ''' strLicenciaTemporal (LicenciaTemporal) and strRegTem (RegistroTem).
-    ''' </summary>
-    Dim strRegistroLicencia As RegistroLicencia
-    Dim strLicenciaTemporal As LicenciaTemporal
     Dim strLicencia As String
     Dim strEmpresa As String
 
@@ -408,18 +393,13 @@ Partial Public Class frmSeg_MenuPrincipal
     Dim strKey As String
     Dim strVerSft As String
 
-    Dim strRegTem As RegistroTem
 
 
     Dim strManualSis As String
     Dim strDirUti As String
 
-    Dim claValUtiKeyDoc As claseValidaUtiKeyDoc
     Dim claManUsu As claseManualUsuario
-    Dim claLic As claseLicenciamiento
-    Dim claLeerLicmacAdr As claseLeerLicMacAdr
 
-    Dim FuncCls As EncDecMD5
 
     Dim strNomSvr As String
     Dim strLinea As String

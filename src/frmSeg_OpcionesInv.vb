@@ -1,6 +1,7 @@
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmSeg_OpcionesInv
     Inherits System.Windows.Forms.Form
 
@@ -161,13 +162,13 @@ Partial Public Class frmSeg_OpcionesInv
     Dim strVectorAnos, strAnos, strTemporal, strSistema, strUsuarioSistema As String
     Dim strVectorOpciones, strOpciones, strNombre, strDatos As String
     ''' <summary>
-    ''' intJ and intMaxOpc also start at 0, like the Integers declared above.
+    ''' intMaxOpc is the last option of the first range, 1 to 86; the second runs from 101 to 200.
     ''' </summary>
-    Dim intJ, intMaxOpc As Integer
+    Dim intJ As Integer
+    Dim intMaxOpc As Integer = 86
     ''' <summary>
-    ''' ctrlChk is declared without bounds, so it is Nothing until ReDim or an array assignment
-    ''' gives it elements. Indexing it before that throws NullReferenceException. A later ReDim
-    ''' without Preserve discards every element already stored.
+    ''' Slots 1 to 86 and 101 to 200 hold the checkbox of that option; slots 0 and 87 to 100 stay
+    ''' Nothing.
     ''' </summary>
-    Dim ctrlChk() As CheckBox
+    Dim ctrlChk(200) As CheckBox
 End Class

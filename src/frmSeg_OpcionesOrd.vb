@@ -29,7 +29,7 @@ Public Class frmSeg_OpcionesOrd
     End Sub
 
     Private Sub frmSeg_OpcionesInv_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim clase As dllActualizaSsDat.modgeneral.claseResizeForm
+        Dim clase As claseResizeForm
         Dim a_clase As claseLogoSierra
 
         strSistema = "13"

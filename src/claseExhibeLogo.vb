@@ -1,0 +1,5 @@
+''' <summary>
+''' Declared by the screens beside claseLogoSierra, which does the work of showing the logo.
+''' </summary>
+Public Class claseExhibeLogo
+End Class

@@ -1,0 +1,2 @@
+Public Class claseManualUsuario
+End Class

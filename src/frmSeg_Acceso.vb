@@ -1,0 +1,3 @@
+Public Class frmSeg_Acceso
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmSeg_ConsultarSeguridad
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmSeg_NombreComercial
+    Inherits System.Windows.Forms.Form
+End Class

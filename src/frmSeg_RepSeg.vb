@@ -1,0 +1,3 @@
+Public Class frmSeg_RepSeg
+    Inherits System.Windows.Forms.Form
+End Class
