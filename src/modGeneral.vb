@@ -27,6 +27,12 @@ Module modGeneral
     Public strActividad As String = ""
     Public claRegSeg As New claseRegistraSeguridad
 
+    ' La conexión a la base de seguridad y su servidor salen de la configuración del programa
+    Sub Lee_Configuracion()
+        modstrCnnBDSEG = Configuration.ConfigurationManager.ConnectionStrings("BDSEG").ConnectionString
+        modSvrSql = New SqlClient.SqlConnectionStringBuilder(modstrCnnBDSEG).DataSource
+    End Sub
+
     Sub Registra_seguridad()
         claRegSeg.NumeroUsuario = modClaveUsuarioAcceso
         claRegSeg.NombreUsuario = modNombreUsuarioAcceso.Trim

@@ -1,0 +1,48 @@
+Imports GalbeNo
+
+Public Class BaseDatosTests
+    Public Sub New()
+        Lee_Configuracion()
+        modClaveUsuarioAcceso = "1"
+        modNombreUsuarioAcceso = "SUPERVISOR"
+    End Sub
+
+    <Fact>
+    Public Sub ConsultarUsuarios_lista_al_supervisor_e_Insertar_entrega_su_clave()
+        Using frm As New frmSeg_ConsultarUsuarios
+            frm.Show()
+            Dim dv As DataView = frm.grdUsuarios.DataSource
+            dv.RowFilter = "SegUsuarios_ClaveUsuario = '1'"
+            Assert.Equal("SUPERVISOR", dv(0)("SegUsuarios_NombreUsuario"))
+            frm.grdUsuarios.CurrentRowIndex = 0
+            OpcionesTests.Oprime(frm, "InsertarToolStripButton")
+        End Using
+        Assert.Equal("1", modClaveUsuario)
+    End Sub
+End Class
+
+Public Class AltaTablaTests
+    Public Sub New()
+        Lee_Configuracion()
+        modClaveUsuarioAcceso = "1"
+        modNombreUsuarioAcceso = "SUPERVISOR"
+    End Sub
+
+    <Fact>
+    Public Sub AltaTabla_guarda_los_minutos_registra_seguridad_e_Iniciar_pone_ceros()
+        Dim intBitacora As Integer = Consulta("SELECT COUNT(*) FROM SegSeguridad")
+        Using frm As New frmSeg_AltaTabla
+            frm.Show()
+            Assert.Equal("PDP", frm.grdLoc.Item(0, 0))
+            frm.grdLoc.CurrentRowIndex = 0
+            Dispara(frm.grdLoc, "OnClick", EventArgs.Empty)
+            frm.txtMin.Text = "12.5"
+            Dispara(frm.txtMin, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            Assert.Equal(12.5, CDbl(Consulta("SELECT aMin FROM vwTabla WHERE aSis = 'PDP'")))
+            Assert.Equal(intBitacora + 1, CInt(Consulta("SELECT COUNT(*) FROM SegSeguridad")))
+            Responde(DialogResult.Yes)
+            OpcionesTests.Oprime(frm, "IniciarToolStripButton")
+        End Using
+        Assert.Equal(0, CInt(Consulta("SELECT COUNT(*) FROM SegTabla WHERE SegTabla_Min <> 0")))
+    End Sub
+End Class
