@@ -15,7 +15,7 @@ Public Class BaseDatosTests
             dv.RowFilter = "SegUsuarios_ClaveUsuario = '1'"
             Assert.Equal("SUPERVISOR", dv(0)("SegUsuarios_NombreUsuario"))
             frm.grdUsuarios.CurrentRowIndex = 0
-            OpcionesTests.Oprime(frm, "InsertarToolStripButton")
+            Oprime(frm, "InsertarToolStripButton")
         End Using
         Assert.Equal("1", modClaveUsuario)
     End Sub
@@ -41,7 +41,7 @@ Public Class AltaTablaTests
             Assert.Equal(12.5, CDbl(Consulta("SELECT aMin FROM vwTabla WHERE aSis = 'PDP'")))
             Assert.Equal(intBitacora + 1, CInt(Consulta("SELECT COUNT(*) FROM SegSeguridad")))
             Responde(DialogResult.Yes)
-            OpcionesTests.Oprime(frm, "IniciarToolStripButton")
+            Oprime(frm, "IniciarToolStripButton")
         End Using
         Assert.Equal(0, CInt(Consulta("SELECT COUNT(*) FROM SegTabla WHERE SegTabla_Min <> 0")))
     End Sub

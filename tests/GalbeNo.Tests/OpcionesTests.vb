@@ -6,13 +6,6 @@ Public Class OpcionesTests
     ' Un vector de opciones con las posiciones 1 y 3 autorizadas
     Const VECTOR As String = "101"
 
-    ' Oprime el botón de la barra de herramientas de la forma que lleva ese nombre
-    Friend Shared Sub Oprime(frm As Form, strBoton As String)
-        For Each ctl As Control In frm.Controls
-            If TypeOf ctl Is ToolStrip Then CType(ctl, ToolStrip).Items(strBoton).PerformClick() : Exit Sub
-        Next
-    End Sub
-
     <Theory>
     <InlineData(GetType(frmSeg_OpcionesAnf))>
     <InlineData(GetType(frmSeg_OpcionesIde))>
