@@ -217,9 +217,9 @@ Partial Public Class frmSeg_MenuPrincipal
                         New SqlParameter("@Autorizaciones", strAutorizacionesUsuario), _
                         New SqlParameter("@Anos", ValorParam(strVectorAnos)), _
                         New SqlParameter("@Sft", strSft), _
-                        New SqlParameter("@Zonas", ValorParam(strZon)), _
+                        New SqlParameter("@Zonas", strZon), _
                         New SqlParameter("@SoloZonas", chkZon.Checked), _
-                        New SqlParameter("@Oficinas", ValorParam(strOfi)), _
+                        New SqlParameter("@Oficinas", strOfi), _
                         New SqlParameter("@SoloOficinas", chkOfi.Checked), _
                         New SqlParameter("@MisReg", chkMisReg.Checked))
 
