@@ -63,6 +63,7 @@ Partial Public Class frmSeg_MenuPrincipal
         strActividad = "Acceso al sistema de seguridad"
         Registra_seguridad()
 
+        ToolStrip1.Items.Add(New ToolStripButton("&Tabla", Nothing, AddressOf TablaToolStripButton_Click, "TablaToolStripButton") With {.ToolTipText = "Tabla de minutos"})
         Msg_Error()
         Crea_controles()
         Proceso_cancelar()

@@ -31,4 +31,35 @@ Partial Public Class frmSeg_MenuPrincipal
 
     End Sub
 
+    Private Sub SeguridadConsultarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeguridadConsultarToolStripButton.Click
+        frmConsultarSeguridad = New frmSeg_ConsultarSeguridad
+        frmConsultarSeguridad.ShowDialog()
+        frmConsultarSeguridad.Dispose()
+    End Sub
+
+    Private Sub SeguridadBorrarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeguridadBorrarToolStripButton.Click
+        frmBorrarSeguridad = New frmSeg_BorrarSeguridad
+        frmBorrarSeguridad.ShowDialog()
+        frmBorrarSeguridad.Dispose()
+    End Sub
+
+    Private Sub TablaToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim objfrmAltaTabla As New frmSeg_AltaTabla
+        objfrmAltaTabla.ShowDialog()
+        objfrmAltaTabla.Dispose()
+    End Sub
+
+    Private Sub ManualToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManualToolStripButton.Click
+        claManUsu = New claseManualUsuario
+        claManUsu.Exhibe_Manual()
+    End Sub
+
+    Private Sub AcercaDeToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeToolStripButton1.Click
+        MessageBox.Show(Me.Text & Chr(13) & Chr(13) & _
+                        "Versión: " & strVersion & Chr(13) & _
+                        "Licencia: " & modClaveLicencia & Chr(13) & _
+                        "Empresa: " & modNombreEmpresa & Chr(13) & _
+                        "Servidor: " & modSvrSql, "Acerca de", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
 End Class

@@ -40,4 +40,47 @@ Module modGeneral
         claRegSeg.Actividad = strActividad.Trim
         claRegSeg.Registra_Seguridad()
     End Sub
+
+    '______________________________________________________ partes comunes de las pantallas de la barra
+    ' Barra de estado: licencia, empresa, número y nombre del supervisor
+    Sub Crea_BarraEstado(ByVal frm As Form)
+        Dim sbaPrincipal As New StatusBar With {.ShowPanels = True, .SizingGrip = False}
+        For Each strPanel As String In New String() {modClaveLicencia, modNombreEmpresa, modClaveUsuarioAcceso, modNombreUsuarioAcceso}
+            sbaPrincipal.Panels.Add(New StatusBarPanel With {.Text = strPanel, .AutoSize = StatusBarPanelAutoSize.Contents})
+        Next
+        frm.Controls.Add(sbaPrincipal)
+    End Sub
+
+    ' Grid de sólo consulta con un estilo por columna: nombre, encabezado y ancho
+    Function Crea_Grid(ByVal strTabla As String, ByVal ParamArray strColumnas() As String) As DataGrid
+        Dim grd As New DataGrid With {.ReadOnly = True, .CaptionVisible = False, .Dock = DockStyle.Fill, .TabStop = False}
+        Dim tbs As New DataGridTableStyle With {.MappingName = strTabla, .RowHeadersVisible = False, .HeaderBackColor = Color.DodgerBlue, .HeaderForeColor = SystemColors.Window}
+        For intI As Integer = 0 To strColumnas.Length - 1 Step 3
+            tbs.GridColumnStyles.Add(New DataGridTextBoxColumnNoActiveCell With {.MappingName = strColumnas(intI), .HeaderText = strColumnas(intI + 1), .Width = CInt(strColumnas(intI + 2))})
+        Next
+        grd.TableStyles.Add(tbs)
+        Return grd
+    End Function
+
+    ' Ajusta la forma y su grid a la pantalla y exhibe el logo como icono
+    Sub Presenta_Forma(ByVal frm As Form, ByVal grd As DataGrid)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(frm, mWidht, mHeight)
+        mGrd = grd
+        oResizeForm.ResizeGrid()
+        Dim oLogoSierra As New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
+        If oLogoSierra.clase_icon IsNot Nothing Then frm.Icon = oLogoSierra.clase_icon
+    End Sub
+
+    ' Llena un DataSet con una consulta de la base de seguridad
+    Function Lee_Tabla(ByVal strSql As String, ByVal strTabla As String, ByVal ParamArray parDatos() As SqlClient.SqlParameter) As DataView
+        Dim dasDatos As New DataSet
+        Using cnnBDSEG As New SqlClient.SqlConnection(modstrCnnBDSEG)
+            Dim dapDatos As New SqlClient.SqlDataAdapter(strSql, cnnBDSEG)
+            dapDatos.SelectCommand.Parameters.AddRange(parDatos)
+            dapDatos.Fill(dasDatos, strTabla)
+        End Using
+        Return dasDatos.Tables(strTabla).DefaultView
+    End Function
 End Module
