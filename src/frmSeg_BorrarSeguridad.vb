@@ -16,7 +16,9 @@ Public Class frmSeg_BorrarSeguridad
         ClientSize = New Size(320, 120)
         Controls.Add(dtpFecha)
         Controls.Add(New Label With {.Text = "Borrar hasta el", .Location = New Point(20, 54), .AutoSize = True})
-        Controls.Add(New ToolStrip(BorrarToolStripButton))
+        Dim tlsBarra As New ToolStrip
+        tlsBarra.Items.Add(BorrarToolStripButton)
+        Controls.Add(tlsBarra)
         Crea_BarraEstado(Me)
     End Sub
 

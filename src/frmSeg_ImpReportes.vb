@@ -19,7 +19,9 @@ Public Class frmSeg_ImpReportes
         StartPosition = FormStartPosition.CenterScreen
         ClientSize = New Size(900, 700)
         Controls.Add(ppcReporte)
-        Controls.Add(New ToolStrip(ImprimirToolStripButton))
+        Dim tlsBarra As New ToolStrip
+        tlsBarra.Items.Add(ImprimirToolStripButton)
+        Controls.Add(tlsBarra)
         Crea_BarraEstado(Me)
     End Sub
 

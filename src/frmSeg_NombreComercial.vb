@@ -25,7 +25,9 @@ Public Class frmSeg_NombreComercial
             New Label With {.Text = "Nombre comercial", .Location = New Point(10, 37), .AutoSize = True}})
         Controls.Add(grdLicencias)
         Controls.Add(pnlDatos)
-        Controls.Add(New ToolStrip(GuardarToolStripButton))
+        Dim tlsBarra As New ToolStrip
+        tlsBarra.Items.Add(GuardarToolStripButton)
+        Controls.Add(tlsBarra)
         Crea_BarraEstado(Me)
         AddHandler grdLicencias.Click, AddressOf grdLicencias_Click
     End Sub

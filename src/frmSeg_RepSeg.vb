@@ -14,7 +14,9 @@ Public Class frmSeg_RepSeg
         StartPosition = FormStartPosition.CenterScreen
         FormBorderStyle = FormBorderStyle.FixedDialog
         ClientSize = New Size(400, 120)
-        Controls.AddRange(New Control() {dtpDesde, dtpHasta, New ToolStrip(ReporteToolStripButton)})
+        Dim tlsBarra As New ToolStrip
+        tlsBarra.Items.Add(ReporteToolStripButton)
+        Controls.AddRange(New Control() {dtpDesde, dtpHasta, tlsBarra})
         Controls.Add(New Label With {.Text = "Desde", .Location = New Point(20, 54), .AutoSize = True})
         Controls.Add(New Label With {.Text = "Hasta", .Location = New Point(210, 54), .AutoSize = True})
         Crea_BarraEstado(Me)
