@@ -16,10 +16,7 @@ Public Class frmSeg_BorrarSeguridad
         ClientSize = New Size(320, 120)
         Controls.Add(dtpFecha)
         Controls.Add(New Label With {.Text = "Borrar hasta el", .Location = New Point(20, 54), .AutoSize = True})
-        Dim tlsBarra As New ToolStrip
-        tlsBarra.Items.Add(BorrarToolStripButton)
-        Controls.Add(tlsBarra)
-        Crea_BarraEstado(Me)
+        Crea_Barras(Me, BorrarToolStripButton)
     End Sub
 
     Private Sub frmSeg_BorrarSeguridad_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -16,7 +16,7 @@ Public Class frmSeg_ConsultarSeguridad
         StartPosition = FormStartPosition.CenterScreen
         ClientSize = New Size(780, 560)
         Controls.Add(grdSeguridad)
-        Crea_BarraEstado(Me)
+        Crea_Barras(Me)
         CType(grdSeguridad.TableStyles(0).GridColumnStyles(0), DataGridTextBoxColumn).Format = "dd/MM/yyyy"
     End Sub
 

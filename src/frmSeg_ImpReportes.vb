@@ -19,10 +19,7 @@ Public Class frmSeg_ImpReportes
         StartPosition = FormStartPosition.CenterScreen
         ClientSize = New Size(900, 700)
         Controls.Add(ppcReporte)
-        Dim tlsBarra As New ToolStrip
-        tlsBarra.Items.Add(ImprimirToolStripButton)
-        Controls.Add(tlsBarra)
-        Crea_BarraEstado(Me)
+        Crea_Barras(Me, ImprimirToolStripButton)
     End Sub
 
     Private Sub frmSeg_ImpReportes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -249,18 +249,14 @@ Partial Public Class frmSeg_MenuPrincipal
     Private Function ValidaCampos() As Boolean
         ErrorProv.SetError(txtClaveUsuario, "")
         ErrorProv.SetError(txtNombreUsuario, "")
-        If txtClaveUsuario.Text.Trim = "" Then
-            Beep()
-            ErrorProv.SetError(txtClaveUsuario, MsgErr(0))
-            txtClaveUsuario.Focus()
-            Return False
-        End If
-        If txtNombreUsuario.Text.Trim = "" Then
-            Beep()
-            ErrorProv.SetError(txtNombreUsuario, MsgErr(0))
-            txtNombreUsuario.Focus()
-            Return False
-        End If
+        For Each txtCampo As TextBox In New TextBox() {txtClaveUsuario, txtNombreUsuario}
+            If txtCampo.Text.Trim = "" Then
+                Beep()
+                ErrorProv.SetError(txtCampo, MsgErr(0))
+                txtCampo.Focus()
+                Return False
+            End If
+        Next
         Return True
     End Function
 

@@ -25,10 +25,7 @@ Public Class frmSeg_NombreComercial
             New Label With {.Text = "Nombre comercial", .Location = New Point(10, 37), .AutoSize = True}})
         Controls.Add(grdLicencias)
         Controls.Add(pnlDatos)
-        Dim tlsBarra As New ToolStrip
-        tlsBarra.Items.Add(GuardarToolStripButton)
-        Controls.Add(tlsBarra)
-        Crea_BarraEstado(Me)
+        Crea_Barras(Me, GuardarToolStripButton)
         AddHandler grdLicencias.Click, AddressOf grdLicencias_Click
     End Sub
 

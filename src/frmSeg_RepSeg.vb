@@ -14,12 +14,10 @@ Public Class frmSeg_RepSeg
         StartPosition = FormStartPosition.CenterScreen
         FormBorderStyle = FormBorderStyle.FixedDialog
         ClientSize = New Size(400, 120)
-        Dim tlsBarra As New ToolStrip
-        tlsBarra.Items.Add(ReporteToolStripButton)
-        Controls.AddRange(New Control() {dtpDesde, dtpHasta, tlsBarra})
+        Controls.AddRange(New Control() {dtpDesde, dtpHasta})
         Controls.Add(New Label With {.Text = "Desde", .Location = New Point(20, 54), .AutoSize = True})
         Controls.Add(New Label With {.Text = "Hasta", .Location = New Point(210, 54), .AutoSize = True})
-        Crea_BarraEstado(Me)
+        Crea_Barras(Me, ReporteToolStripButton)
     End Sub
 
     Private Sub frmSeg_RepSeg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

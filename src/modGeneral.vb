@@ -42,8 +42,17 @@ Module modGeneral
     End Sub
 
     '______________________________________________________ partes comunes de las pantallas de la barra
-    ' Barra de estado: licencia, empresa, número y nombre del supervisor
-    Sub Crea_BarraEstado(ByVal frm As Form)
+    ' Barra de herramientas con sus botones, si los hay, y barra de estado: licencia, empresa,
+    ' número y nombre del supervisor
+    Sub Crea_Barras(ByVal frm As Form, ByVal ParamArray tsbBotones() As ToolStripItem)
+        If tsbBotones.Length > 0 Then
+            ' uno por uno: Mono no exhibe los que recibe el constructor de ToolStrip
+            Dim tlsBarra As New ToolStrip
+            For Each tsbBoton As ToolStripItem In tsbBotones
+                tlsBarra.Items.Add(tsbBoton)
+            Next
+            frm.Controls.Add(tlsBarra)
+        End If
         Dim sbaPrincipal As New StatusBar With {.ShowPanels = True, .SizingGrip = False}
         For Each strPanel As String In New String() {modClaveLicencia, modNombreEmpresa, modClaveUsuarioAcceso, modNombreUsuarioAcceso}
             sbaPrincipal.Panels.Add(New StatusBarPanel With {.Text = strPanel, .AutoSize = StatusBarPanelAutoSize.Contents})

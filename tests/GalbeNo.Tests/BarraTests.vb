@@ -13,11 +13,15 @@ Public Class BarraTests
                  " VALUES ('" & strFecha & " 00:00:00', '10:00:00', '1', 'P', '" & strActividad & "')")
     End Sub
 
-    ' Las páginas que el reporte abierto dibuja en la vista previa
-    Function Paginas(frm As frmSeg_ImpReportes) As Integer
+    ' Oprime el botón que abre frmSeg_ImpReportes y devuelve las páginas que su vista previa dibuja
+    Function Paginas(frm As Form, strBoton As String) As Integer
         Dim ctlPrevia As New PreviewPrintController
-        frm.docReporte.PrintController = ctlPrevia
-        frm.docReporte.Print()
+        EnModal(Sub(f)
+                    CType(f, frmSeg_ImpReportes).docReporte.PrintController = ctlPrevia
+                    CType(f, frmSeg_ImpReportes).docReporte.Print()
+                    f.Close()
+                End Sub)
+        Oprime(frm, strBoton)
         Return ctlPrevia.GetPreviewPageInfo().Length
     End Function
 
@@ -61,11 +65,7 @@ Public Class BarraTests
             frm.Show()
             frm.dtpDesde.Value = New Date(2002, 2, 2)
             frm.dtpHasta.Value = New Date(2002, 2, 2)
-            EnModal(Sub(f)
-                        intPaginas = Paginas(f)
-                        f.Close()
-                    End Sub)
-            Oprime(frm, "ReporteToolStripButton")
+            intPaginas = Paginas(frm, "ReporteToolStripButton")
         End Using
         Assert.Equal("Reporte de seguridad", strModal)
         Assert.Equal(1, intPaginas)
@@ -78,11 +78,7 @@ Public Class BarraTests
         Dim intPaginas As Integer
         Using frm As New frmSeg_ConsultarUsuarios
             frm.Show()
-            EnModal(Sub(f)
-                        intPaginas = Paginas(f)
-                        f.Close()
-                    End Sub)
-            Oprime(frm, "ImprimirToolStripButton")
+            intPaginas = Paginas(frm, "ImprimirToolStripButton")
         End Using
         Assert.Equal("Catálogo de usuarios", strModal)
         Assert.Equal(1, intPaginas)

@@ -19,14 +19,6 @@ Public Class BaseDatosTests
         End Using
         Assert.Equal("1", modClaveUsuario)
     End Sub
-End Class
-
-Public Class AltaTablaTests
-    Public Sub New()
-        Lee_Configuracion()
-        modClaveUsuarioAcceso = "1"
-        modNombreUsuarioAcceso = "SUPERVISOR"
-    End Sub
 
     <Fact>
     Public Sub AltaTabla_guarda_los_minutos_registra_seguridad_e_Iniciar_pone_ceros()
