@@ -66,7 +66,6 @@ Partial Public Class frmSeg_MenuPrincipal
         ToolStrip1.Items.Add(New ToolStripButton("&Tabla", Nothing, AddressOf TablaToolStripButton_Click, "TablaToolStripButton") With {.ToolTipText = "Tabla de minutos"})
         Msg_Error()
         Crea_controles()
-        Proceso_cancelar()
 
         Dim oResizeForm As New claseResizeForm
         oResizeForm.ResizeForm(Me, mWidht, mHeight)
@@ -81,6 +80,7 @@ Partial Public Class frmSeg_MenuPrincipal
             Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
         End Try
+        Proceso_cancelar()
         bolLoad = False
     End Sub
 
