@@ -12,7 +12,8 @@ Public Class claseManualUsuario
             Exit Sub
         End If
         Try
-            Process.Start(strManual)
+            ' En Unix el visor del escritorio abre el documento
+            If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", """" & strManual & """") Else Process.Start(strManual)
         Catch ex As Exception
             MessageBox.Show("No se pudo abrir el manual: " & ex.Message, "Manual", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try

@@ -7,8 +7,9 @@ Module Ayudas
     ' Título de la última ventana modal atendida
     Public strModal As String
 
-    ' Hace accion con la próxima ventana modal (un MessageBox o una forma abierta con ShowDialog)
-    Sub EnModal(accion As Action(Of Form))
+    ' Hace accion con la próxima ventana modal (un MessageBox o una forma abierta con ShowDialog);
+    ' detener el reloj que devuelve deja de esperarla
+    Function EnModal(accion As Action(Of Form)) As Timer
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  For Each frm As Form In Application.OpenForms
@@ -21,7 +22,8 @@ Module Ayudas
                                  Next
                              End Sub
         tmr.Start()
-    End Sub
+        Return tmr
+    End Function
 
     Sub Responde(dlgRespuesta As DialogResult)
         EnModal(Sub(frm) frm.DialogResult = dlgRespuesta)

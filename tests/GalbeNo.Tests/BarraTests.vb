@@ -120,4 +120,26 @@ Public Class BarraTests
         claManual.Exhibe_Manual()
         Assert.Equal("Manual", strModal)
     End Sub
+
+    <Fact>
+    Public Sub El_manual_se_entrega_al_visor_del_escritorio()
+        ' Un xdg-open de la prueba, primero en el PATH, anota el documento que recibe
+        Dim strCarpeta As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Dim strAnotado As String = IO.Path.Combine(strCarpeta, "abierto")
+        IO.File.WriteAllText(IO.Path.Combine(strCarpeta, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & strAnotado & ".tmp"" && mv """ & strAnotado & ".tmp"" """ & strAnotado & """" & vbLf)
+        Process.Start("chmod", "+x """ & IO.Path.Combine(strCarpeta, "xdg-open") & """").WaitForExit()
+        Dim strPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", strCarpeta & ":" & strPath)
+        Dim claManual As New claseManualUsuario With {.strManual = IO.Path.Combine(strCarpeta, "Manual del usuario.txt")}
+        IO.File.WriteAllText(claManual.strManual, "Manual")
+        Dim tmr As Timer = EnModal(Sub(f) f.Close())
+        claManual.Exhibe_Manual()
+        Environment.SetEnvironmentVariable("PATH", strPath)
+        For i = 1 To 100
+            If IO.File.Exists(strAnotado) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        tmr.Stop()
+        Assert.Equal(claManual.strManual, IO.File.ReadAllText(strAnotado).TrimEnd())
+    End Sub
 End Class
