@@ -77,8 +77,20 @@ Public Class frmSeg_ImpReportes
     End Sub
 
     Private Sub ImprimirToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimirToolStripButton.Click
+        ' Se imprimen las imágenes de las páginas que dibuja la vista previa: así salen en Mono como
+        ' en pantalla, y la vista previa conserva las suyas
+        Dim ctlPrevia As New PreviewPrintController
+        Dim docPaginas As New PrintDocument With {.DocumentName = strTitulo}
+        Dim intPagina As Integer = 0
+        AddHandler docPaginas.PrintPage, Sub(s As Object, ev As PrintPageEventArgs)
+                                             ev.Graphics.DrawImage(ctlPrevia.GetPreviewPageInfo()(intPagina).Image, ev.PageBounds)
+                                             intPagina += 1
+                                             ev.HasMorePages = intPagina < ctlPrevia.GetPreviewPageInfo().Length
+                                         End Sub
         Try
+            docReporte.PrintController = ctlPrevia
             docReporte.Print()
+            docPaginas.Print()
         Catch ex As Exception
             MessageBox.Show("No se pudo imprimir: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -75,13 +75,23 @@ Public Class BarraTests
 
     <Fact>
     Public Sub ConsultarUsuarios_imprime_el_catalogo()
-        Dim intPaginas As Integer
+        ' La impresora PDF de CUPS deja cada trabajo en ~/PDF
+        Dim strSalida As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim intAntes As Integer = If(IO.Directory.Exists(strSalida), IO.Directory.GetFiles(strSalida, "*.pdf").Length, 0)
         Using frm As New frmSeg_ConsultarUsuarios
             frm.Show()
-            intPaginas = Paginas(frm, "ImprimirToolStripButton")
+            EnModal(Sub(f)
+                        Oprime(f, "ImprimirToolStripButton")
+                        f.Close()
+                    End Sub)
+            Oprime(frm, "ImprimirToolStripButton")
         End Using
         Assert.Equal("Catálogo de usuarios", strModal)
-        Assert.Equal(1, intPaginas)
+        For i = 1 To 300
+            If IO.Directory.Exists(strSalida) AndAlso IO.Directory.GetFiles(strSalida, "*.pdf").Length > intAntes Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal(intAntes + 1, IO.Directory.GetFiles(strSalida, "*.pdf").Length)
     End Sub
 
     <Fact>
