@@ -32,7 +32,7 @@ Public Class FRMSeg_OpcionesLIC
         strUsuarioSistema = modClaveUsuario & strSistema
         ' Pads the options to 200 characters; for "101", 197 zeros follow. modOpciones must trim
         ' to 200 characters or fewer, or the StrDup count goes negative.
-        strVectorOpciones = modOpciones & StrDup(200 - Len(modOpciones.Trim()), "0")
+        strVectorOpciones = modOpciones.Trim() & StrDup(200 - Len(modOpciones.Trim()), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
         End If

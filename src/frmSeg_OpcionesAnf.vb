@@ -40,7 +40,7 @@ Public Class frmSeg_OpcionesAnf
         strUsuarioSistema = modClaveUsuario & strSistema
         ' Pads to 200 characters with "0" so Mid can read positions 1 to 24 even for a short or
         ' empty string; "1101" becomes "1101" followed by 196 zeros.
-        strVectorOpciones = modOpciones & StrDup((200 - Len(modOpciones.Trim)), "0")
+        strVectorOpciones = modOpciones.Trim & StrDup((200 - Len(modOpciones.Trim)), "0")
 
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")

@@ -33,7 +33,7 @@ Public Class frmSeg_OpcionesIde
         strUsuarioSistema = modClaveUsuario & strSistema
         ' Pads with "0" so options missing from the stored string read as not authorized; e.g.
         ' "11010" becomes 200 characters ending in 195 zeros.
-        strVectorOpciones = modOpciones & StrDup(200 - Len(modOpciones.Trim), "0")
+        strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
 
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, ("0"))

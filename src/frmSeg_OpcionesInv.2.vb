@@ -11,7 +11,7 @@ Partial Public Class frmSeg_OpcionesInv
         ' can be read and written with Mid. For example, a 4-character "1101" gets 196 zeros
         ' appended and becomes 200 long. StrDup rejects a negative count, so modOpciones must hold
         ' no more than 200 characters once trimmed.
-        strVectorOpciones = modOpciones & StrDup(200 - Len(modOpciones.Trim), "0")
+        strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
         End If

@@ -37,7 +37,7 @@ Public Class frmSeg_OpcionesOrd
 
         ' Pads the loaded vector with zeros to 200 characters so options missing from a shorter
         ' string read as denied. For example, "101" becomes "101" followed by 197 zeros.
-        strVectorOpciones = modOpciones & StrDup(200 - Len(modOpciones.Trim), "0")
+        strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
         End If

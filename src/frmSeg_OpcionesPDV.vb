@@ -15,7 +15,7 @@ Public Class frmSeg_OpcionesPDV
         strUsuarioSistema = modClaveUsuario + strSistema
         ' Pads the vector to 200 characters with zeros. For example, "101" becomes "101" plus 197
         ' zeros. If the trimmed value is longer than 200, StrDup gets a negative count and throws.
-        strVectorOpciones = modOpciones + StrDup(200 - Len(modOpciones.Trim), "0")
+        strVectorOpciones = modOpciones.Trim + StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
         End If

@@ -21,7 +21,7 @@ Public Class frmSeg_OpcionesPOL
         ' Pads the loaded string with zeros to 200 characters, so every position from 1 to 58
         ' exists before Mid$ reads or writes it. A 58-character value, for example, gets 142 zeros
         ' appended.
-        strVectorOpciones = (modOpciones + StrDup(200 - Len(modOpciones.Trim), "0"))
+        strVectorOpciones = (modOpciones.Trim + StrDup(200 - Len(modOpciones.Trim), "0"))
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
         End If

@@ -28,7 +28,7 @@ Public Class frmSeg_OpcionesPdp
         strUsuarioSistema = modClaveUsuario & strSistema
         ' Pads the flags to 200 characters with "0" so every position the loops read exists; e.g.
         ' "101" plus 197 zeros leaves options 4 to 33 unchecked.
-        strVectorOpciones = modOpciones & StrDup(200 - (Len(modOpciones.Trim)), "0")
+        strVectorOpciones = modOpciones.Trim & StrDup(200 - (Len(modOpciones.Trim)), "0")
         If strVectorOpciones = "" Then strVectorOpciones = StrDup(200, "0")
         ' Must run before Exhibe_chkOpciones, which would hit empty ctrlChk slots otherwise.
         Crea_controles()

@@ -46,7 +46,7 @@ Public Class frmSeg_OpcionesPre
         ' Pads the stored string with "0" up to 200 characters, counting its trimmed length. For
         ' example, a 32-character value gets 168 zeros appended. If the trimmed length exceeds
         ' 200, StrDup receives a negative count and throws an ArgumentException.
-        strVectorOpciones = modOpciones & StrDup(200 - Len(modOpciones.Trim), "0")
+        strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
 
         'Busca si el vector existe
         If strVectorOpciones = "" Then

@@ -34,7 +34,7 @@ Public Class frmSeg_OpcionesPru
         strUsuarioSistema = modClaveUsuario & strSistema
         ' The option string is padded with "0" to 200 characters, so every position read or
         ' written below exists. A 41-character string gets 159 zeros appended.
-        strVectorOpciones = modOpciones & StrDup(200 - Len(modOpciones.Trim()), "0")
+        strVectorOpciones = modOpciones.Trim() & StrDup(200 - Len(modOpciones.Trim()), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
         End If

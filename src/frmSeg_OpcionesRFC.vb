@@ -20,7 +20,7 @@ Public Class frmSeg_OpcionesRFC
         strUsuarioSistema = modClaveUsuario + strSistema
         ' Pads the flags to 200 characters with "0", so every position Mid reads or writes exists.
         ' For example, 29 stored flags get 171 zeros added.
-        strVectorOpciones = modOpciones + StrDup(200 - Len(modOpciones.Trim), "0")
+        strVectorOpciones = modOpciones.Trim + StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
         End If

@@ -32,7 +32,7 @@ Public Class frmSeg_OpcionesSol
 		strUsuarioSistema = modClaveUsuario & strSistema
 
 		'Inicializa vector global de opciones
-		strVectorOpciones = modOpciones & Microsoft.VisualBasic.StrDup(200 - Len(modOpciones.Trim), "0")
+		strVectorOpciones = modOpciones.Trim & Microsoft.VisualBasic.StrDup(200 - Len(modOpciones.Trim), "0")
 		' The padding above turns "101" into "101" plus 197 zeros, 200 characters.
 		If strVectorOpciones = "" Then
 			strVectorOpciones = Microsoft.VisualBasic.StrDup(200, "0")

@@ -24,7 +24,7 @@ Public Class frmSeg_OpcionesVEN
         strUsuarioSistema = modClaveUsuario & strSistema
         ' Pads the flags to 200 characters so each position from 1 to 27 exists. StrDup throws if
         ' the trimmed string is over 200 characters.
-        strVectorOpciones = modOpciones & StrDup(200 - Len(modOpciones.Trim), "0")
+        strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then strVectorOpciones = StrDup(200, "0")
 
         ' Must run before Exhibe_chkOpciones, which reads the array and would hit empty slots.

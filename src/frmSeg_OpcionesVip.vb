@@ -35,7 +35,7 @@ Public Class frmSeg_OpcionesVip
         strUsuarioSistema = modClaveUsuario & strSistema
         ' Pads to 200 flag characters. For example, "1010" gets 196 "0"s appended. A trimmed value
         ' longer than 200 gives StrDup a negative count, and it throws.
-        strVectorOpciones = modOpciones & StrDup(200 - Len(modOpciones.Trim), "0")
+        strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
         End If

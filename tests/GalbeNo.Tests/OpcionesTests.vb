@@ -23,12 +23,15 @@ Public Class OpcionesTests
     <InlineData(GetType(FRMSeg_OpcionesLIC))>
     Public Sub Opciones_muestra_guarda_y_autoriza_el_vector(tipo As Type)
         modClaveUsuario = "7"
-        modOpciones = VECTOR
-        Using frm As Form = Activator.CreateInstance(tipo)
-            frm.Show()
-            Oprime(frm, "GuardarToolStripButton")
-        End Using
-        Assert.Equal(VECTOR & StrDup(197, "0"), modOpciones)
+        ' También como lo deja una columna de ancho fijo, con blancos al final
+        For Each strLeido As String In {VECTOR, VECTOR & Space(197)}
+            modOpciones = strLeido
+            Using frm As Form = Activator.CreateInstance(tipo)
+                frm.Show()
+                Oprime(frm, "GuardarToolStripButton")
+            End Using
+            Assert.Equal(VECTOR & StrDup(197, "0"), modOpciones)
+        Next
         Using frm As Form = Activator.CreateInstance(tipo)
             frm.Show()
             Oprime(frm, "AutorizaToolStripButton")
