@@ -203,13 +203,12 @@ Public Class frmSeg_AltaTabla
             dapLoc.UpdateCommand = New SqlCommand(strLoc, cnnBDLoc)
             ' Actualiza_datos runs whatever is in strDatos, so it must be set before the call.
             strDatos = strLoc
-            Call Actualiza_datos(New SqlParameter("@Min", ValorParam(txtMin.Text)), _
+            ' Actualiza_datos shows its own errors; a failed update is not logged and its fields stay.
+            If Not Actualiza_datos(New SqlParameter("@Min", ValorParam(txtMin.Text)), _
                                  New SqlParameter("@Sis", ValorParam(lblSis.Text)), _
-                                 New SqlParameter("@Tip", ValorParam(lblTip.Text)))
+                                 New SqlParameter("@Tip", ValorParam(lblTip.Text))) Then Exit Sub
             '
             strMsg = lblSis.Text & "  " & lblNomSis.Text & "  " & lblTip.Text & "  " & lblNomTip.Text & "  " & txtMin.Text
-            ' Actualiza_datos shows its own errors and does not rethrow, so the log entry and the
-            ' reload follow even when the update failed.
             strTipo = "M"
             strActividad = "Modificación tabla:  " & strMsg
             Call Registra_seguridad()
@@ -224,7 +223,7 @@ Public Class frmSeg_AltaTabla
         End Try
     End Sub
     '============================================================================================= ACTUALIZA DATOS
-    Private Sub Actualiza_datos(ByVal ParamArray parDatos() As SqlParameter)
+    Private Function Actualiza_datos(ByVal ParamArray parDatos() As SqlParameter) As Boolean
         '                             ACTUALIZACIÓN DE DATOS
         Try
             cnnBDLoc.ConnectionString = modstrCnnBDSEG
@@ -233,6 +232,7 @@ Public Class frmSeg_AltaTabla
             cmdDatos = New SqlCommand(strDatos, cnnBDLoc)
             cmdDatos.Parameters.AddRange(parDatos)
             cmdDatos.ExecuteNonQuery()
+            Actualiza_datos = True
 
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -245,7 +245,7 @@ Public Class frmSeg_AltaTabla
             cnnBDLoc.Close()
             cnnBDLoc.Dispose()
         End Try
-    End Sub
+    End Function
     '============================================================================================= INICIALIZAR_CAMPOS
     Private Sub Inicializar_Campos()
         '
@@ -316,7 +316,7 @@ Public Class frmSeg_AltaTabla
                     " SET SegTabla_Min = " + PreparaStr(CStr(0))
             dapLoc.DeleteCommand = New SqlCommand(strLoc, cnnBDLoc)
             strDatos = strLoc
-            Call Actualiza_datos()
+            If Not Actualiza_datos() Then Exit Sub
             '
             strTipo = "P"
             strActividad = "Se inicializó tabla de minutos."

@@ -37,4 +37,24 @@ Public Class BaseDatosTests
         End Using
         Assert.Equal(0, CInt(Consulta("SELECT COUNT(*) FROM SegTabla WHERE SegTabla_Min <> 0")))
     End Sub
+
+    <Fact>
+    Public Sub AltaTabla_no_registra_la_modificacion_que_no_se_guardo()
+        Dim strCnn As String = modstrCnnBDSEG
+        Dim intBitacora As Integer = Consulta("SELECT COUNT(*) FROM SegSeguridad")
+        Using frm As New frmSeg_AltaTabla
+            frm.Show()
+            frm.grdLoc.CurrentRowIndex = 0
+            Dispara(frm.grdLoc, "OnClick", EventArgs.Empty)
+            frm.txtMin.Text = "7.5"
+            ' La conexión se pierde durante la actualización y vuelve al cerrar su aviso de error
+            modstrCnnBDSEG = strCnn.Replace(",14333", ",1") & ";Connect Timeout=1"
+            EnModal(Sub(f)
+                        modstrCnnBDSEG = strCnn
+                        f.DialogResult = DialogResult.OK
+                    End Sub)
+            Dispara(frm.txtMin, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        End Using
+        Assert.Equal(intBitacora, CInt(Consulta("SELECT COUNT(*) FROM SegSeguridad")))
+    End Sub
 End Class
