@@ -16,6 +16,7 @@ Partial Public Class frmSeg_MenuPrincipal
         'GENERA EL REPORTE DE AUDITORIA O DE SEGUIMIENTO
         Dim objfrmRepSeg As New frmSeg_RepSeg
         objfrmRepSeg.ShowDialog()
+        objfrmRepSeg.Dispose()
     End Sub
 
     Private Sub NuevoToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NuevoToolStripButton.Click
