@@ -26,7 +26,7 @@ Public Class FRMSeg_OpcionesLIC
     ''' </summary>
     Dim ctrlChk(3) As CheckBox
 
-    Private Sub frmSeg_OpcionesCer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FRMSeg_OpcionesLIC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         strSistema = "40"
         strUsuarioSistema = modClaveUsuario & strSistema

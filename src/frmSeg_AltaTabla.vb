@@ -57,7 +57,7 @@ Public Class frmSeg_AltaTabla
 
     Dim bLoad As Boolean = True
     '====================================================================================== LOAD
-    Private Sub frmPdv_AltaTabla_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_AltaTabla_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' Clearing first leaves txtMin disabled until a grid row is picked, so a save cannot run
         ' before a row is chosen.
         Call Inicializar_Campos()

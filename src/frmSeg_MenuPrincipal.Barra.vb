@@ -24,10 +24,7 @@ Partial Public Class frmSeg_MenuPrincipal
         Proceso_cancelar()
     End Sub
 
-    ''' <summary>
-    ''' Wired to BorrarToolStripButton, so this runs the delete of the current record.
-    ''' </summary>
-    Private Sub ImprimirToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BorrarToolStripButton.Click
+    Private Sub BorrarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BorrarToolStripButton.Click
         Proceso_borrar()
 
     End Sub

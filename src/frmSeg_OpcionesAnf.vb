@@ -33,7 +33,7 @@ Public Class frmSeg_OpcionesAnf
     Private ctrlChk(24) As CheckBox
 #End Region
 
-    Private Sub frmSeg_OpcionesInv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_OpcionesAnf_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '//Elementos del sistema.
         strSistema = "09"

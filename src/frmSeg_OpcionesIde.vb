@@ -28,7 +28,7 @@ Public Class frmSeg_OpcionesIde
     ''' </summary>
     Dim ctrlChk(13) As CheckBox
     
-    Private Sub frmSeg_OpcionesCer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_OpcionesIde_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "24"
         strUsuarioSistema = modClaveUsuario & strSistema
         ' Pads with "0" so options missing from the stored string read as not authorized; e.g.

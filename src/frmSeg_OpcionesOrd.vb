@@ -28,7 +28,7 @@ Public Class frmSeg_OpcionesOrd
         InitializeComponent()
     End Sub
 
-    Private Sub frmSeg_OpcionesInv_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_OpcionesOrd_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim clase As claseResizeForm
         Dim a_clase As claseLogoSierra
 

@@ -10,7 +10,7 @@ Public Class frmSeg_OpcionesPDV
     ''' </summary>
     Dim ctrlChk(64) As CheckBox
 
-    Private Sub frmSeg_OpcionesANV_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_OpcionesPDV_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "45"
         strUsuarioSistema = modClaveUsuario + strSistema
         ' Pads the vector to 200 characters with zeros. For example, "101" becomes "101" plus 197

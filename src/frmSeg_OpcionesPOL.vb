@@ -15,7 +15,7 @@ Public Class frmSeg_OpcionesPOL
     ''' </summary>
     Dim ctrlChk(intMaxOpc) As CheckBox
 
-    Private Sub frmSeg_OpcionesInv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_OpcionesPOL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "32"
         strUsuarioSistema = modClaveUsuario + strSistema
         ' Pads the loaded string with zeros to 200 characters, so every position from 1 to 58

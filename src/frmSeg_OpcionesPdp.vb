@@ -23,7 +23,7 @@ Public Class frmSeg_OpcionesPdp
     ''' </summary>
     Dim ctrlChk(33) As CheckBox
 
-    Private Sub frmSeg_OpcionesInv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_OpcionesPdp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "22"
         strUsuarioSistema = modClaveUsuario & strSistema
         ' Pads the flags to 200 characters with "0" so every position the loops read exists; e.g.

@@ -34,7 +34,7 @@ Public Class frmSeg_OpcionesPre
     ''' </summary>
     Dim ctrlChk(32) As CheckBox
 
-    Private Sub frmSeg_OpcionesInv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_OpcionesPre_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Sistema
         strSistema = "16" 'Seguridad

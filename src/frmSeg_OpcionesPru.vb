@@ -29,7 +29,7 @@ Public Class frmSeg_OpcionesPru
 
 #End Region
 
-    Private Sub frmSeg_OpcionesCer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_OpcionesPru_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "11"
         strUsuarioSistema = modClaveUsuario & strSistema
         ' The option string is padded with "0" to 200 characters, so every position read or

@@ -26,7 +26,7 @@ Public Class frmSeg_OpcionesSol
 	''' </summary>
 	Dim ctrlChk(3) As CheckBox
 
-	Private Sub frmSeg_OpcionesCer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub frmSeg_OpcionesSol_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 		strSistema = "37"
 		strUsuarioSistema = modClaveUsuario & strSistema

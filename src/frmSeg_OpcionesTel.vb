@@ -40,7 +40,7 @@ Public Class frmSeg_OpcionesTel
     ''' </summary>
     Private ctrlChk(intMaxOpc) As CheckBox     'Matriz de controles tipo checkBox
 
-    Private Sub frmSeg_OpcionesCer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_OpcionesTel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "37"
 
         'Clave de usuario y sistema a autorizar:

@@ -19,7 +19,7 @@ Public Class frmSeg_OpcionesVEN
     ''' </summary>
     Dim ctrlChk(intMaxOpc) As CheckBox
 
-    Private Sub frmSeg_OpcionesCer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeg_OpcionesVEN_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "38"
         strUsuarioSistema = modClaveUsuario & strSistema
         ' Pads the flags to 200 characters so each position from 1 to 27 exists. StrDup throws if
