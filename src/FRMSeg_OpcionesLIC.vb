@@ -30,8 +30,6 @@ Public Class FRMSeg_OpcionesLIC
 
         strSistema = "40"
         strUsuarioSistema = modClaveUsuario & strSistema
-        ' Pads the options to 200 characters; for "101", 197 zeros follow. modOpciones must trim
-        ' to 200 characters or fewer, or the StrDup count goes negative.
         strVectorOpciones = modOpciones.Trim() & StrDup(200 - Len(modOpciones.Trim()), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
@@ -81,8 +79,6 @@ Public Class FRMSeg_OpcionesLIC
 
         For intJ = 1 To intMaxOpc
             If ctrlChk(intJ).Checked = True Then
-                ' Mid overwrites in place, so characters past intMaxOpc keep their loaded values
-                ' when saved.
                 Mid(strVectorOpciones, intJ, 1) = "1"
             Else
                 Mid(strVectorOpciones, intJ, 1) = "0"

@@ -110,7 +110,6 @@ Public Class frmSeg_AltaTabla
     End Sub
     '========================================================================================== CLICK
     Private Sub grdLoc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles grdLoc.Click, grdLoc.DoubleClick
-        ' CurrentRowIndex is -1 when the grid has no current row.
         If grdLoc.CurrentRowIndex = -1 Then Exit Sub
         grdLoc.Select(grdLoc.CurrentRowIndex)
         txtMin.Enabled = True
@@ -119,7 +118,6 @@ Public Class frmSeg_AltaTabla
         lblNomSis.Text = davLoc.Item(grdLoc.CurrentRowIndex)("aNomSis").ToString.Trim
         lblTip.Text = davLoc.Item(grdLoc.CurrentRowIndex)("aTip").ToString.Trim
         lblNomTip.Text = davLoc.Item(grdLoc.CurrentRowIndex)("aNomTip").ToString.Trim
-        ' "##0.00" always shows two decimals, e.g. 5 gives "5.00" and 12.5 gives "12.50".
         txtMin.Text = Format(davLoc.Item(grdLoc.CurrentRowIndex)("aMin"), "##0.00").ToString
         txtMin.Focus()
     End Sub
@@ -155,8 +153,6 @@ Public Class frmSeg_AltaTabla
     '=============================================================================================== EXHIBE LOCALIZACIONES
     Private Sub Exhibe_Loc()
         Try
-            ' The connection string is set before every Open because this same connection object
-            ' is closed and disposed at the end of each call and reused by Actualiza_datos.
             cnnBDLoc.ConnectionString = modstrCnnBDSEG
             cnnBDLoc.Open()
 
@@ -194,8 +190,6 @@ Public Class frmSeg_AltaTabla
     '=============================================================================================== ACTUALIZAR REGISTRO
     Private Sub Actualizar_Registro()
         Try
-            ' Sis and Tip together pick the row. Blank labels become NULL through ValorParam, and
-            ' under the default ANSI_NULLS setting "= NULL" matches no row.
             strLoc = "UPDATE SegTabla" & _
                      " SET SegTabla_Min = @Min" & _
                      " WHERE SegTabla_Sis = @Sis" & _
@@ -302,14 +296,12 @@ Public Class frmSeg_AltaTabla
     '        _____________________________________________________________    BOTON DE PONER EN CERO TODOS LOS TIEMPOS
     Private Sub IniciarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IniciarToolStripButton.Click
         Beep()
-        ' Button2 (No) is the default, so pressing Enter does not reset the table.
         Respuesta = MessageBox.Show("¿ Desea poner ceros en toda la tabla ? " + Chr(13) + Chr(13) + _
                                     "Confirmar...", _
                                     "Inicializar...", _
                                      MessageBoxButtons.YesNo, _
                                      MessageBoxIcon.Question, _
                                      MessageBoxDefaultButton.Button2)
-        ' This works because DialogResult.Yes and MsgBoxResult.Yes both have the value 6.
         If Respuesta = MsgBoxResult.Yes Then
             ' There is no WHERE, so every row is set. PreparaStr turns "0" into '0'.
             strLoc = "UPDATE SegTabla" & _

@@ -166,7 +166,6 @@ Public Class frmSeg_ConsultarUsuarios
         Dim frm As New frmSeg_ImpReportes
         'indicar el shared variable con el reporte a ejecutar
         modRep = 1
-        ' ShowDialog blocks, so the activity is recorded only after the report window closes.
         frm.ShowDialog()
 
         'registra seguridad

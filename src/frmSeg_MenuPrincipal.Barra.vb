@@ -6,7 +6,6 @@ Partial Public Class frmSeg_MenuPrincipal
         Cursor.Current = Cursors.WaitCursor
         Dim objfrmSeg_NombreComercial As New frmSeg_NombreComercial
         objfrmSeg_NombreComercial.ShowDialog()
-        ' A form shown with ShowDialog is not disposed when it closes, so dispose it here.
         objfrmSeg_NombreComercial.Dispose()
         Cursor.Current = Cursors.Default
 

@@ -5,21 +5,10 @@ Imports System.Management
 Partial Public Class frmSeg_MenuPrincipal
 	Inherits System.Windows.Forms.Form
 #Region "DECLARACION DE VARIABLES"
-    ''' <summary>
-    ''' Components added to this container are disposed together with it when the form is disposed.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Friend WithEvents lets methods bind to these controls with Handles. Assigning a different
-    ''' control to the field moves those bindings to the new instance.
-    ''' </summary>
     Friend WithEvents PicLogoF As System.Windows.Forms.PictureBox
     Friend WithEvents PicLogoX As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' A Windows Forms Timer raises Tick on the UI thread. Its handler may touch controls directly,
-    ''' but a slow handler freezes the form while it runs.
-    ''' </summary>
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
@@ -71,9 +60,6 @@ Partial Public Class frmSeg_MenuPrincipal
     Friend WithEvents chkNOM As System.Windows.Forms.CheckBox
     Friend WithEvents chkCNT As System.Windows.Forms.CheckBox
     Friend WithEvents chkStatusActivo As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' An error icon stays beside its control until that control's error text is cleared.
-    ''' </summary>
     Friend WithEvents ErrorProv As System.Windows.Forms.ErrorProvider
     Friend WithEvents imlToolBar As System.Windows.Forms.ImageList
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
@@ -187,11 +173,6 @@ Partial Public Class frmSeg_MenuPrincipal
 
 #Region "Declaracion de formularios del sistema"
 
-	''' <summary>
-	''' Dim at class level declares a Private field, and these stay Nothing until an instance is
-	''' assigned. A form opened with Show is disposed when it closes and cannot be shown again,
-	''' while one opened with ShowDialog is only hidden.
-	''' </summary>
 	Dim frmAcceso As frmSeg_Acceso
 	Dim frmAnoOperacion As frmSeg_AnoOperacion
 	Dim frmBorrarSeguridad As frmSeg_BorrarSeguridad
@@ -199,9 +180,6 @@ Partial Public Class frmSeg_MenuPrincipal
 	Dim frmConsultarUsuarios As frmSeg_ConsultarUsuarios
 	Dim frmMsgConecSql As frmSeg_MsgConecSql
 
-	''' <summary>
-	''' A Process object keeps a handle to the started process until it is disposed.
-	''' </summary>
 	Private proProc As System.Diagnostics.Process
     Private claExhibeLogo As claseExhibeLogo
 
@@ -209,29 +187,16 @@ Partial Public Class frmSeg_MenuPrincipal
 #End Region
 
 #Region "Declaracion de conexiones y classes"
-	''' <summary>
-	''' These are four separate connections. Each opens and closes on its own, and a transaction
-	''' begun on one does not cover commands run on another.
-	''' </summary>
 	Dim cnnBDSEG As System.Data.SqlClient.SqlConnection
 	Dim cnnBDSegTab As System.Data.SqlClient.SqlConnection
 	Dim cnnBDSegOpc As System.Data.SqlClient.SqlConnection
 	Dim cnnBDAut As SqlClient.SqlConnection
 
 
-	''' <summary>
-	''' SqlDataAdapter.Fill opens a closed connection and closes it again afterwards, but it leaves
-	''' an already open connection open.
-	''' </summary>
 	Private dapUsuarios As SqlClient.SqlDataAdapter
 	Private dasUsuarios As DataSet
 	Private strUsuarios As String
 	Dim cmdUsuarios As SqlClient.SqlCommand
-	''' <summary>
-	''' A SqlConnection allows only one open SqlDataReader at a time unless MARS is enabled in its
-	''' connection string. A reader must therefore be closed before another command runs on the same
-	''' connection.
-	''' </summary>
 	Dim darUsuarios As SqlClient.SqlDataReader
 	Dim strUsuarioSistema As String
 
@@ -305,16 +270,8 @@ Partial Public Class frmSeg_MenuPrincipal
 
 #Region "Declaracion del resto de avariables"
 
-    ''' <summary>
-    ''' This has no As clause and Option Strict is Off, so it is an Object. Calls and conversions on
-    ''' it are late bound and fail only at run time.
-    ''' </summary>
     Dim Respuesta
 
-	''' <summary>
-	''' Booleans start as False, Integers as 0 and Strings as Nothing on each new form instance
-	''' until they are first assigned.
-	''' </summary>
 	Dim bolError As Boolean
 
 	Dim bolExisteUsuario As Boolean
@@ -328,9 +285,6 @@ Partial Public Class frmSeg_MenuPrincipal
 	Dim strDoc As String
     Dim strDocumento As String
 
-    ''' <summary>
-    ''' This is Nothing until it is assigned or sized with ReDim.
-    ''' </summary>
     Dim MsgErr() As String
 
     Dim strClaveSupervisor As String
@@ -347,10 +301,6 @@ Partial Public Class frmSeg_MenuPrincipal
     Private str1 As String
     Private str2 As String
 
-    ''' <summary>
-    ''' These arrays are Nothing until they are sized or assigned, so indexing them before that
-    ''' throws.
-    ''' </summary>
     Dim ctrlSis() As CheckBox
     Dim ctrlOpc() As Button
     Dim strOpc() As String
@@ -383,9 +333,6 @@ Partial Public Class frmSeg_MenuPrincipal
     Dim strPathSierraTxt As String
     Dim strVerSO As String
 
-    ''' <summary>
-    ''' This is declared As String, not Boolean, and it is a separate field from bolLoad.
-    ''' </summary>
     Dim bLoad As String
     Dim strPath As String
     Dim strSft As String
@@ -405,10 +352,6 @@ Partial Public Class frmSeg_MenuPrincipal
     Dim strLinea As String
     Dim strPathSsDat As String
     Dim objStreamReader As System.IO.StreamReader
-    ''' <summary>
-    ''' Like Respuesta, this is an untyped Object. Members called on it are resolved at run time,
-    ''' not checked at compile time.
-    ''' </summary>
     Dim objDesencriptado
     Dim objStreamWriter As System.IO.StreamWriter
     Dim objEncriptado
@@ -419,11 +362,6 @@ Partial Public Class frmSeg_MenuPrincipal
 #End Region
 #End Region
 
-    ''' <summary>
-    ''' All four names are String arrays, because the As String clause applies to every name in the
-    ''' list. Each stays Nothing until ReDim or an assignment, so indexing one before that throws
-    ''' NullReferenceException.
-    ''' </summary>
     Dim strSist(), strTip(), strNomSist(), strNomTip() As String
     Dim intMin As Integer
     Dim strSisX As String

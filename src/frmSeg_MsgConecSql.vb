@@ -14,8 +14,6 @@ Public Class frmSeg_MsgConecSql
     Public Overloads Sub Show(ByVal Message As String)
         lblStatus.Text = Message
         Me.Show()
-        ' DoEvents lets the label repaint before the caller's blocking connection work
-        ' continues.
         System.Windows.Forms.Application.DoEvents()
     End Sub
 

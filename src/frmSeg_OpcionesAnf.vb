@@ -94,8 +94,6 @@ Public Class frmSeg_OpcionesAnf
         For intJ = 1 To intMaxOpc
 
             If ctrlChk(intJ).Checked = True Then
-                ' The Mid statement replaces in place, so the length stays the same and characters
-                ' after position 24 are kept as loaded.
                 Mid(strVectorOpciones, intJ, 1) = "1"
             Else
                 Mid(strVectorOpciones, intJ, 1) = "0"

@@ -72,8 +72,6 @@ Public Class frmSeg_OpcionesIde
 
         For intJ = 1 To intMaxOpc
             If ctrlChk(intJ).Checked = True Then
-                ' The Mid statement overwrites one character in place, so positions past 13 keep
-                ' their loaded value.
                 Mid(strVectorOpciones, intJ, 1) = "1"
             Else
                 Mid(strVectorOpciones, intJ, 1) = "0"

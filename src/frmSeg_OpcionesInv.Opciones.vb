@@ -7,10 +7,6 @@ Partial Public Class frmSeg_OpcionesInv
         ' System code of this screen, appended to the user key to build strUsuarioSistema.
         strSistema = "14"
         strUsuarioSistema = modClaveUsuario & strSistema
-        ' Pads the incoming vector with zeros up to 200 characters so every position from 1 to 200
-        ' can be read and written with Mid. For example, a 4-character "1101" gets 196 zeros
-        ' appended and becomes 200 long. StrDup rejects a negative count, so modOpciones must hold
-        ' no more than 200 characters once trimmed.
         strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
@@ -23,19 +19,15 @@ Partial Public Class frmSeg_OpcionesInv
 
         Dim res As New claseResizeForm
         res.ResizeForm(Me, mWidht, mHeight) 'anchura y altura original
-        ' Centers after resizing so the position is based on the final size.
         CenterToScreen()
 
         objLogo = New claseLogoSierra
         objLogo.clase_ExhibeLogo()
-        ' A failure to set the logo image is swallowed, so the screen still opens with its default
-        ' picture.
         Try
             PicLogo.Image = objLogo.clase_picLogo1c
         Catch ex As Exception
 
         End Try
-        ' A failure to set the icon is swallowed in the same way, leaving the default icon.
         Try
             Me.Icon = objLogo.clase_icon
         Catch ex As Exception
@@ -47,8 +39,7 @@ Partial Public Class frmSeg_OpcionesInv
     ''' <summary>
     ''' Copies checkbox states into the vector in two ranges: main options 1 to intMaxOpc, and the
     ''' block 101 to 200. Positions between intMaxOpc and 101 are never written, so they keep
-    ''' whatever the caller passed in. The Mid statement replaces characters in place, so the string
-    ''' keeps its length.
+    ''' whatever the caller passed in.
     ''' </summary>
     Private Sub Cargar_VectorOpciones()
 
@@ -316,8 +307,6 @@ Partial Public Class frmSeg_OpcionesInv
         ' closing it any other way leaves the caller's value unchanged.
         modOpciones = strVectorOpciones
 
-        ' Closes only after modOpciones has been written, so the caller reads the saved value once
-        ' the form is gone.
         Me.Close()
 
     End Sub

@@ -5,18 +5,7 @@ Imports CrystalDecisions.Shared
 Partial Public Class frmSeg_OpcionesInv
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Every part of a partial class shares these fields, so all parts must sit in the GalbeNo
-    ''' namespace and the same assembly. This part names Form as the base type, and another part may
-    ''' repeat that but may not name a different one. The control fields below are only references
-    ''' and stay Nothing until they are assigned.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
-    ''' <summary>
-    ''' Each WithEvents field lets a method in any part of this class attach to it with a Handles
-    ''' clause. Assigning another control to the field moves those handlers to the new control, and
-    ''' assigning Nothing detaches them.
-    ''' </summary>
     Friend WithEvents lblVectorOpciones As System.Windows.Forms.Label
     Friend WithEvents lblNombre As System.Windows.Forms.Label
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
@@ -31,11 +20,6 @@ Partial Public Class frmSeg_OpcionesInv
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' The checkbox numbers run from 01 to 86 and from 101 to 200, and 87 to 100 are not used. The
-    ''' declaration order here is irregular and does not set placement or tab order. Any loop over
-    ''' the options has to go by the numbers in the names, not by this order.
-    ''' </summary>
     Friend WithEvents chk08 As System.Windows.Forms.CheckBox
     Friend WithEvents chk07 As System.Windows.Forms.CheckBox
     Friend WithEvents chk06 As System.Windows.Forms.CheckBox
@@ -134,31 +118,10 @@ Partial Public Class frmSeg_OpcionesInv
     Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
     Friend WithEvents Label32 As System.Windows.Forms.Label
     Friend WithEvents Label31 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Dim at class level declares a Private field, so claExhibeLogo is reachable only from the
-    ''' parts of this class. It is Nothing until an instance is assigned.
-    ''' </summary>
     Dim claExhibeLogo As claseExhibeLogo
-    ''' <summary>
-    ''' In VB.NET one As clause types every name in the list, so both fields are Boolean, and both
-    ''' start as False.
-    ''' </summary>
     Dim bolExisteRegistro, bolError As Boolean
-    ''' <summary>
-    ''' Respuesta is typed Object, so it can hold the result of any call, but using it as a specific
-    ''' type needs a conversion. A value type stored in it is boxed.
-    ''' </summary>
     Dim Respuesta As Object
-    ''' <summary>
-    ''' Every name before As Integer is an Integer and starts at 0, so reading a counter or index
-    ''' before it is set gives zero rather than an error.
-    ''' </summary>
     Dim intI, intAno, intSistema, intMensaje As Integer
-    ''' <summary>
-    ''' These strings start as Nothing, not as an empty string. Calling a String method on one
-    ''' before it is assigned throws NullReferenceException, while &amp; concatenation treats
-    ''' Nothing as empty.
-    ''' </summary>
     Dim strVectorAnos, strAnos, strTemporal, strSistema, strUsuarioSistema As String
     Dim strVectorOpciones, strOpciones, strNombre, strDatos As String
     ''' <summary>

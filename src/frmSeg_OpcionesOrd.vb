@@ -78,9 +78,6 @@ Public Class frmSeg_OpcionesOrd
     Private Sub Cargar_VectorOpciones()
         For intJ = 1 To intMaxOpc
             If ctrlChk(intJ).Checked = True Then
-                ' The Mid statement replaces one character in place and never lengthens the
-                ' string, so the vector must hold at least intMaxOpc characters. Positions after
-                ' 37 keep their loaded values.
                 Mid(strVectorOpciones, intJ, 1) = "1"
             Else
                 Mid(strVectorOpciones, intJ, 1) = "0"

@@ -13,8 +13,6 @@ Public Class frmSeg_OpcionesPDV
     Private Sub frmSeg_OpcionesPDV_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "45"
         strUsuarioSistema = modClaveUsuario + strSistema
-        ' Pads the vector to 200 characters with zeros. For example, "101" becomes "101" plus 197
-        ' zeros. If the trimmed value is longer than 200, StrDup gets a negative count and throws.
         strVectorOpciones = modOpciones.Trim + StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
@@ -49,8 +47,6 @@ Public Class frmSeg_OpcionesPDV
     Private Sub Cargar_VectorOpciones()
         For intJ = 1 To intMaxOpc
             If ctrlChk(intJ).Checked Then
-                ' The Mid statement overwrites one character in place, so the length stays 200.
-                ' Only positions 1 to 64 are touched, and the rest keep their loaded values.
                 Mid(strVectorOpciones, intJ, 1) = "1"
             Else
                 Mid(strVectorOpciones, intJ, 1) = "0"

@@ -18,9 +18,6 @@ Public Class frmSeg_OpcionesPOL
     Private Sub frmSeg_OpcionesPOL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "32"
         strUsuarioSistema = modClaveUsuario + strSistema
-        ' Pads the loaded string with zeros to 200 characters, so every position from 1 to 58
-        ' exists before Mid$ reads or writes it. A 58-character value, for example, gets 142 zeros
-        ' appended.
         strVectorOpciones = (modOpciones.Trim + StrDup(200 - Len(modOpciones.Trim), "0"))
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
@@ -55,8 +52,6 @@ Public Class frmSeg_OpcionesPOL
     Private Sub Cargar_VectorOpciones()
         For intJ = 1 To intMaxOpc
             If ctrlChk(intJ).Checked = True Then
-                ' The Mid$ statement overwrites one character in place and never lengthens the
-                ' string, which is why the padding on load is needed.
                 Mid$(strVectorOpciones, intJ, 1) = "1"
             Else
                 Mid$(strVectorOpciones, intJ, 1) = "0"

@@ -43,9 +43,6 @@ Public Class frmSeg_OpcionesPre
         'y el vector que identifica el grupo de opciones que regirán al usuario normal.
         strUsuarioSistema = modClaveUsuario & strSistema
 
-        ' Pads the stored string with "0" up to 200 characters, counting its trimmed length. For
-        ' example, a 32-character value gets 168 zeros appended. If the trimmed length exceeds
-        ' 200, StrDup receives a negative count and throws an ArgumentException.
         strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
 
         'Busca si el vector existe
@@ -59,7 +56,6 @@ Public Class frmSeg_OpcionesPre
         'Exhibe las opciones del grupo
         Exhibe_chkOpciones()
 
-        ' Panel indexes follow the order of the AddRange call in InitializeComponent.
         sbaPrincipal.Panels().Item(0).Text = modClaveLicencia
         sbaPrincipal.Panels().Item(1).Text = modNombreEmpresa
         sbaPrincipal.Panels().Item(2).Text = modClaveUsuarioAcceso
@@ -91,8 +87,6 @@ Public Class frmSeg_OpcionesPre
         'Establece el vector de las opciones
         For intJ = 1 To intMaxOpc
             If ctrlChk(intJ).Checked Then
-                ' Mid overwrites in place, so positions after intMaxOpc in the 200-character
-                ' string keep their loaded values.
                 Mid(strVectorOpciones, intJ, 1) = "1"
             Else
                 Mid(strVectorOpciones, intJ, 1) = "0"

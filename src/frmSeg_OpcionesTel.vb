@@ -46,9 +46,6 @@ Public Class frmSeg_OpcionesTel
         'Clave de usuario y sistema a autorizar:
         strUsuarioSistema = modClaveUsuario & strSistema
 
-        ' Pads the stored flags with "0" up to 200 characters, e.g. "101" becomes "101" followed
-        ' by 197 zeros. A trimmed value over 200 characters gives StrDup a negative count, which
-        ' it rejects.
         strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")

@@ -22,8 +22,6 @@ Public Class frmSeg_OpcionesVEN
     Private Sub frmSeg_OpcionesVEN_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "38"
         strUsuarioSistema = modClaveUsuario & strSistema
-        ' Pads the flags to 200 characters so each position from 1 to 27 exists. StrDup throws if
-        ' the trimmed string is over 200 characters.
         strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then strVectorOpciones = StrDup(200, "0")
 
@@ -56,7 +54,6 @@ Public Class frmSeg_OpcionesVEN
     Private Sub Cargar_VectorOpciones()
         For intJ = 1 To intMaxOpc
             If ctrlChk(intJ).Checked Then
-                ' Mid overwrites in place, so positions after intMaxOpc keep their loaded values.
                 Mid(strVectorOpciones, intJ, 1) = "1"
             Else
                 Mid(strVectorOpciones, intJ, 1) = "0"

@@ -33,8 +33,6 @@ Public Class frmSeg_OpcionesVip
     Private Sub frmSeg_OpcionesVip_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "18"
         strUsuarioSistema = modClaveUsuario & strSistema
-        ' Pads to 200 flag characters. For example, "1010" gets 196 "0"s appended. A trimmed value
-        ' longer than 200 gives StrDup a negative count, and it throws.
         strVectorOpciones = modOpciones.Trim & StrDup(200 - Len(modOpciones.Trim), "0")
         If strVectorOpciones = "" Then
             strVectorOpciones = StrDup(200, "0")
