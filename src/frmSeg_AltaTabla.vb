@@ -118,7 +118,7 @@ Public Class frmSeg_AltaTabla
         lblNomSis.Text = davLoc.Item(grdLoc.CurrentRowIndex)("aNomSis").ToString.Trim
         lblTip.Text = davLoc.Item(grdLoc.CurrentRowIndex)("aTip").ToString.Trim
         lblNomTip.Text = davLoc.Item(grdLoc.CurrentRowIndex)("aNomTip").ToString.Trim
-        txtMin.Text = Format(davLoc.Item(grdLoc.CurrentRowIndex)("aMin"), "##0.00").ToString
+        txtMin.Text = Format(davLoc.Item(grdLoc.CurrentRowIndex)("aMin"), "##0.00")
         txtMin.Focus()
     End Sub
     '===================================================================================== VALIDA BAJA DE LOCALIZACION
@@ -164,16 +164,14 @@ Public Class frmSeg_AltaTabla
             ' The table name "tabLoc" must match the MappingName of DataGridTableStyle1, or the
             ' column styles are not applied.
             dapLoc.Fill(dasLoc, "tabLoc")
-            datLoc = dasLoc.Tables("tabLoc")
 
             If Not dasLoc Is Nothing Then
-                davLoc = New DataView
                 davLoc = dasLoc.Tables("tabLoc").DefaultView
                 grdLoc.DataSource = davLoc
             End If
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
 
             'Libera los recursos
@@ -190,13 +188,10 @@ Public Class frmSeg_AltaTabla
     '=============================================================================================== ACTUALIZAR REGISTRO
     Private Sub Actualizar_Registro()
         Try
-            strLoc = "UPDATE SegTabla" & _
+            strDatos = "UPDATE SegTabla" & _
                      " SET SegTabla_Min = @Min" & _
                      " WHERE SegTabla_Sis = @Sis" & _
                      " AND SegTabla_Tip = @Tip"
-            dapLoc.UpdateCommand = New SqlCommand(strLoc, cnnBDLoc)
-            ' Actualiza_datos runs whatever is in strDatos, so it must be set before the call.
-            strDatos = strLoc
             ' Actualiza_datos shows its own errors; a failed update is not logged and its fields stay.
             If Not Actualiza_datos(New SqlParameter("@Min", ValorParam(txtMin.Text)), _
                                  New SqlParameter("@Sis", ValorParam(lblSis.Text)), _
@@ -213,7 +208,7 @@ Public Class frmSeg_AltaTabla
 
         Catch error_variable As Exception        ' Atrapar los errores
             Beep()
-            MessageBox.Show(error_variable.Message.ToString)
+            MessageBox.Show(error_variable.Message)
         End Try
     End Sub
     '============================================================================================= ACTUALIZA DATOS
@@ -229,7 +224,7 @@ Public Class frmSeg_AltaTabla
             Actualiza_datos = True
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
 
             'Libera los recursos
@@ -304,10 +299,8 @@ Public Class frmSeg_AltaTabla
                                      MessageBoxDefaultButton.Button2)
         If Respuesta = MsgBoxResult.Yes Then
             ' There is no WHERE, so every row is set. PreparaStr turns "0" into '0'.
-            strLoc = "UPDATE SegTabla" & _
-                    " SET SegTabla_Min = " + PreparaStr(CStr(0))
-            dapLoc.DeleteCommand = New SqlCommand(strLoc, cnnBDLoc)
-            strDatos = strLoc
+            strDatos = "UPDATE SegTabla" & _
+                    " SET SegTabla_Min = " + PreparaStr("0")
             If Not Actualiza_datos() Then Exit Sub
             '
             strTipo = "P"

@@ -95,8 +95,7 @@ Public Class frmSeg_ConsultarUsuarios
         End If
         ' The grid is bound to the view, so its row index follows the view's current sort order.
         ' Reading from the view rather than the table keeps the key right after a column sort.
-        strUsuarios = davUsuarios(grdUsuarios.CurrentRowIndex)("SegUsuarios_ClaveUsuario").ToString
-        modClaveUsuario = strUsuarios
+        modClaveUsuario = davUsuarios(grdUsuarios.CurrentRowIndex)("SegUsuarios_ClaveUsuario").ToString
     End Sub
 
 
@@ -129,17 +128,15 @@ Public Class frmSeg_ConsultarUsuarios
             ' The table name must stay "SegUsuarios" to match DataGridTableStyle1.MappingName, or
             ' the four styled columns are not applied.
             dapUsuarios.Fill(dasUsuarios, "SegUsuarios")
-            datUsuarios = dasUsuarios.Tables("SegUsuarios")
 
             If Not dasUsuarios Is Nothing Then
-                davUsuarios = New DataView
                 davUsuarios = dasUsuarios.Tables("SegUsuarios").DefaultView
                 grdUsuarios.DataSource = davUsuarios
             End If
 
         Catch exc As Exception
             ' After a failure the grid stays empty, so CurrentRowIndex is -1 and picks do nothing.
-            MessageBox.Show("Error al exhibir grid:" & CStr(Err.Number) & " " & Err.Description, "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            MessageBox.Show("Error al exhibir grid:" & Err.Number & " " & Err.Description, "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
             ' The connection is closed here even when Fill fails. The grid then works only from
             ' the data already loaded.

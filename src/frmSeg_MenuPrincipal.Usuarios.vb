@@ -105,7 +105,7 @@ Partial Public Class frmSeg_MenuPrincipal
 
     Private Sub txtZonOfi_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtZon1.KeyDown, txtZon2.KeyDown, txtZon3.KeyDown, txtZon4.KeyDown, txtZon5.KeyDown, txtZon6.KeyDown, txtZon7.KeyDown, txtZon8.KeyDown, txtOfi1.KeyDown, txtOfi2.KeyDown, txtOfi3.KeyDown, txtOfi4.KeyDown, txtOfi5.KeyDown
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
-            Me.SelectNextControl(CType(sender, Control), True, True, True, True)
+            Me.SelectNextControl(sender, True, True, True, True)
         End If
     End Sub
 
@@ -327,7 +327,7 @@ Partial Public Class frmSeg_MenuPrincipal
             cmdDatos.ExecuteNonQuery()
             Return True
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         Finally
             cnnBDSEG.Close()
