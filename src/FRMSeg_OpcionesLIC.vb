@@ -22,9 +22,8 @@ Public Class FRMSeg_OpcionesLIC
     Dim intMaxOpc As Integer = 3
     ''' <summary>
     ''' Index 0 stays unused so each index matches its 1-based position in the options string.
-    ''' intMaxOpc must match the last filled index.
     ''' </summary>
-    Dim ctrlChk(3) As CheckBox
+    Dim ctrlChk(intMaxOpc) As CheckBox
 
     Private Sub FRMSeg_OpcionesLIC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

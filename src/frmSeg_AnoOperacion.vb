@@ -8,11 +8,8 @@ Public Class frmSeg_AnoOperacion
     Dim strVectorAnos, strAnos, strAno, strTemporal, strAutorizaciones As String
     Dim MsgErr(10) As String
     Dim intJ As Integer
-    ''' <summary>
-    ''' Must not exceed the upper bound of ctrlCmb.
-    ''' </summary>
     Dim intMaxSistemas As Integer = 45
-    Dim ctrlCmb(45) As ComboBox
+    Dim ctrlCmb(intMaxSistemas) As ComboBox
     Dim strCmb As String
     Private Sub frmSeg_AnoOperacion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strVectorAnos = Space(200)

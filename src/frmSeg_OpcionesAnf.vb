@@ -30,7 +30,7 @@ Public Class frmSeg_OpcionesAnf
     ''' <summary>
     ''' Index 0 is unused; character j of the string maps to chkNN with NN = j.
     ''' </summary>
-    Private ctrlChk(24) As CheckBox
+    Private ctrlChk(intMaxOpc) As CheckBox
 #End Region
 
     Private Sub frmSeg_OpcionesAnf_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

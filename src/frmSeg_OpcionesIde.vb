@@ -26,7 +26,7 @@ Public Class frmSeg_OpcionesIde
     ''' <summary>
     ''' Slot 0 is never used; slots 1 to 13 hold chk01 to chk13, so flag position J belongs to chkJ.
     ''' </summary>
-    Dim ctrlChk(13) As CheckBox
+    Dim ctrlChk(intMaxOpc) As CheckBox
     
     Private Sub frmSeg_OpcionesIde_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "24"

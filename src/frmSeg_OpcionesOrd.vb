@@ -17,11 +17,10 @@ Public Class frmSeg_OpcionesOrd
     Dim strVectorOpciones, strOpciones, strNombre, strDatos As String
     Private intJ As Integer
     ''' <summary>
-    ''' Must match the upper bound of ctrlChk and the number of chkNN controls. Index 0 is never
-    ''' used.
+    ''' Index 0 is never used.
     ''' </summary>
     Private intMaxOpc As Integer = 37
-    Dim ctrlChk(37) As System.Windows.Forms.CheckBox
+    Dim ctrlChk(intMaxOpc) As System.Windows.Forms.CheckBox
 
     Public Sub New()
         MyBase.New()

@@ -8,7 +8,7 @@ Public Class frmSeg_OpcionesPDV
     ''' <summary>
     ''' Slot 0 is left empty so index n, chk(n) and character n of the 1-based vector all match.
     ''' </summary>
-    Dim ctrlChk(64) As CheckBox
+    Dim ctrlChk(intMaxOpc) As CheckBox
 
     Private Sub frmSeg_OpcionesPDV_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "45"

@@ -21,7 +21,7 @@ Public Class frmSeg_OpcionesPdp
     ''' <summary>
     ''' Slot 0 is unused so that index j matches chk j and character j of the flag string.
     ''' </summary>
-    Dim ctrlChk(33) As CheckBox
+    Dim ctrlChk(intMaxOpc) As CheckBox
 
     Private Sub frmSeg_OpcionesPdp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strSistema = "22"

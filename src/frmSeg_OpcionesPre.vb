@@ -32,7 +32,7 @@ Public Class frmSeg_OpcionesPre
     ''' Slot 0 is never used, so slots 1 to 32 line up with the 1-based positions that Mid uses on
     ''' the option string.
     ''' </summary>
-    Dim ctrlChk(32) As CheckBox
+    Dim ctrlChk(intMaxOpc) As CheckBox
 
     Private Sub frmSeg_OpcionesPre_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

@@ -21,11 +21,10 @@ Public Class frmSeg_OpcionesPru
     Private intJ As Integer
 
     ''' <summary>
-    ''' This must equal the upper bound of ctrlChk and the last index filled in Crea_controles.
     ''' Index 0 is never used.
     ''' </summary>
     Private intMaxOpc As Integer = 41
-    Dim ctrlChk(41) As System.Windows.Forms.CheckBox
+    Dim ctrlChk(intMaxOpc) As System.Windows.Forms.CheckBox
 
 #End Region
 

@@ -12,7 +12,7 @@ Public Class frmSeg_OpcionesRFC
     ''' Index 0 is never used, so entry N, chkNN and character N of the flag string all refer to the
     ''' same option.
     ''' </summary>
-    Dim ctrlChk(29) As CheckBox
+    Dim ctrlChk(intMaxOpc) As CheckBox
 
     Private Sub frmSeg_OpcionesRFC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

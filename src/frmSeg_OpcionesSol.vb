@@ -24,7 +24,7 @@ Public Class frmSeg_OpcionesSol
 	''' Index 0 stays unused so checkbox N matches character N of the option string, which Mid
 	''' counts from 1.
 	''' </summary>
-	Dim ctrlChk(3) As CheckBox
+	Dim ctrlChk(intMaxOpc) As CheckBox
 
 	Private Sub frmSeg_OpcionesSol_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

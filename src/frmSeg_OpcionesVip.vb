@@ -10,15 +10,12 @@ Public Class frmSeg_OpcionesVip
     Dim strVectorOpciones As String, strOpciones As String, strNombre As String
     Dim strDatos As String
     Dim intJ As Integer
-    ''' <summary>
-    ''' Must not exceed the upper bound of ctrlChk or the entries filled in Crea_controles.
-    ''' </summary>
     Dim intMaxOpc As Integer = 23
 
     ''' <summary>
     ''' Index 0 is never used, so indices match Mid's 1-based positions.
     ''' </summary>
-    Dim ctrlChk(23) As CheckBox
+    Dim ctrlChk(intMaxOpc) As CheckBox
 
     Public Sub New()
         MyBase.New()
