@@ -48,25 +48,25 @@ Public Class FRMSeg_OpcionesLIC
         Me.sbaPrincipal.Panels(5).Text = mLicpc
 
         '// Autoajustar si es de titulo o de sub menu
-        Dim objAjustaForma As New claseResizeForm
-        objAjustaForma.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
         Me.CenterToScreen()
 
 
         '// Logo
-        Dim objSierraLogo As claseLogoSierra
-        objSierraLogo = New claseLogoSierra
-        objSierraLogo.clase_ExhibeLogo()
+        Dim oLogoSierra As claseLogoSierra
+        oLogoSierra = New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
 
         '// Logo image
         Try
-            Me.PicLogo.Image = objSierraLogo.clase_picLogo1c
+            Me.PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
 
         End Try
         '// icono
         Try
-            Me.Icon = objSierraLogo.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
 
         End Try

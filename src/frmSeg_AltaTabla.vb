@@ -206,9 +206,9 @@ Public Class frmSeg_AltaTabla
             Call Exhibe_Loc()
             Beep()
 
-        Catch error_variable As Exception        ' Atrapar los errores
+        Catch ex As Exception        ' Atrapar los errores
             Beep()
-            MessageBox.Show(error_variable.Message)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     '============================================================================================= ACTUALIZA DATOS

@@ -30,19 +30,19 @@ Public Class frmSeg_AnoOperacion
         Activar_sistemas()
 
         'Establecer la posicion del formulario de acuerdo a la resolucion de pantalla
-        Dim myresiz As New claseResizeForm
-        myresiz.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
         Me.CenterToScreen()
 
-        Dim mylogo As claseLogoSierra = New claseLogoSierra()
-        mylogo.clase_ExhibeLogo()
+        Dim oLogoSierra As claseLogoSierra = New claseLogoSierra()
+        oLogoSierra.clase_ExhibeLogo()
         ' A logo or icon that fails to load is ignored, so the form still opens.
         Try
-            PicLogo.Image = mylogo.clase_picLogo1c
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
         End Try
         Try
-            Me.Icon = mylogo.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
         End Try
     End Sub

@@ -38,32 +38,32 @@ Public Class frmSeg_ConsultarUsuarios
         Tool_tips()
         modStrSort = ""
 
-        Dim clase_LogoSierra As claseLogoSierra
+        Dim oLogoSierra As claseLogoSierra
 
-        Dim clase_ResizeForm As New claseResizeForm
-        clase_ResizeForm.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
         mGrd = Me.grdUsuarios
-        clase_ResizeForm.ResizeGrid()
+        oResizeForm.ResizeGrid()
         Me.CenterToScreen()
 
         'declarar instancia la clase
-        clase_LogoSierra = New claseLogoSierra
+        oLogoSierra = New claseLogoSierra
         'instanciar el método de la clase
-        clase_LogoSierra.clase_ExhibeLogo()
+        oLogoSierra.clase_ExhibeLogo()
 
         'si el logo existe en la PC
         Try
             ' If this fails, the designer's logo stays in place.
-            Me.PicLogo.Image = clase_LogoSierra.clase_picLogo1c
-        Catch exc As Exception
+            Me.PicLogo.Image = oLogoSierra.clase_picLogo1c
+        Catch ex As Exception
 
         End Try
 
         'si el logo existe en la PC
         Try
             ' If this fails, the default icon stays in place.
-            Me.Icon = clase_LogoSierra.clase_icon
-        Catch exc As Exception
+            Me.Icon = oLogoSierra.clase_icon
+        Catch ex As Exception
 
         End Try
 
@@ -134,7 +134,7 @@ Public Class frmSeg_ConsultarUsuarios
                 grdUsuarios.DataSource = davUsuarios
             End If
 
-        Catch exc As Exception
+        Catch ex As Exception
             ' After a failure the grid stays empty, so CurrentRowIndex is -1 and picks do nothing.
             MessageBox.Show("Error al exhibir grid:" & Err.Number & " " & Err.Description, "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally

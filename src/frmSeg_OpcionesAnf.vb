@@ -60,17 +60,17 @@ Public Class frmSeg_OpcionesAnf
             .Panels.Item(5).Text = mLicpc
         End With
 
-        Dim objResizeForm As New claseResizeForm
+        Dim oResizeForm As New claseResizeForm
 
-        With objResizeForm
+        With oResizeForm
             .ResizeForm(Me, mWidht, mHeight)
         End With
         Me.CenterToScreen()
 
-        Dim mclaseLogoSierra As New claseLogoSierra
+        Dim oLogoSierra As New claseLogoSierra
 
         '//Cargar el logo desde la clase.
-        With mclaseLogoSierra
+        With oLogoSierra
             .clase_ExhibeLogo()
         End With
 
@@ -78,13 +78,13 @@ Public Class frmSeg_OpcionesAnf
         '//El siguiente evento toma el logo de la clase.
         Try
             ' If the class throws, the designer image stays.
-            PicLogo.Image = mclaseLogoSierra.clase_picLogo1c
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
         End Try
 
         '//El siguiente evento toma el icono de la clase.
         Try
-            Me.Icon = mclaseLogoSierra.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
         End Try
 

@@ -50,8 +50,8 @@ Public Class frmSeg_OpcionesIde
         sbaPrincipal.Panels(4).Text = modSvrSql
         sbaPrincipal.Panels(5).Text = mLicpc
 
-        Dim oResizeProperty As New claseResizeForm
-        oResizeProperty.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
 
         CenterToScreen()
         Dim oLogoSierra As claseLogoSierra

@@ -2,7 +2,7 @@ Partial Public Class frmSeg_OpcionesInv
     Inherits System.Windows.Forms.Form
 
     Private Sub frmSeg_OpcionesInv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim objLogo As claseLogoSierra
+        Dim oLogoSierra As claseLogoSierra
 
         ' System code of this screen, appended to the user key to build strUsuarioSistema.
         strSistema = "14"
@@ -17,19 +17,19 @@ Partial Public Class frmSeg_OpcionesInv
         Exhibe_chkOpciones()
 
 
-        Dim res As New claseResizeForm
-        res.ResizeForm(Me, mWidht, mHeight) 'anchura y altura original
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight) 'anchura y altura original
         CenterToScreen()
 
-        objLogo = New claseLogoSierra
-        objLogo.clase_ExhibeLogo()
+        oLogoSierra = New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
         Try
-            PicLogo.Image = objLogo.clase_picLogo1c
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
 
         End Try
         Try
-            Me.Icon = objLogo.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
 
         End Try

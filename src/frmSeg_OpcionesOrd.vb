@@ -28,8 +28,8 @@ Public Class frmSeg_OpcionesOrd
     End Sub
 
     Private Sub frmSeg_OpcionesOrd_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim clase As claseResizeForm
-        Dim a_clase As claseLogoSierra
+        Dim oResizeForm As claseResizeForm
+        Dim oLogoSierra As claseLogoSierra
 
         strSistema = "13"
         strUsuarioSistema = modClaveUsuario & strSistema
@@ -52,25 +52,25 @@ Public Class frmSeg_OpcionesOrd
         sbaPrincipal.Panels(4).Text = modSvrSql
         sbaPrincipal.Panels(5).Text = mLicpc
 
-        clase = New claseResizeForm
+        oResizeForm = New claseResizeForm
 
-        clase.ResizeForm(Me, mWidht, mHeight)
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
 
         'Centra el formulario en el centro de la pantalla independientemente de la resolución usada
         Me.CenterToScreen()
 
-        a_clase = New claseLogoSierra
-        a_clase.clase_ExhibeLogo()
+        oLogoSierra = New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
 
         'carga icono
         Try
             ' If this fails, the designer image stays.
-            PicLogo.Image = a_clase.clase_picLogo1c
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
         End Try
 
         Try
-            Me.Icon = a_clase.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
         End Try
     End Sub

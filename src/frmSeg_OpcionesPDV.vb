@@ -27,19 +27,19 @@ Public Class frmSeg_OpcionesPDV
         sbaPrincipal.Panels(4).Text = modSvrSql
         sbaPrincipal.Panels(5).Text = mLicpc
         'Redimensionando forma
-        Dim Tam As New claseResizeForm
-        Tam.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
 
         Me.CenterToScreen()
-        Dim Logo As New claseLogoSierra
-        Logo.clase_ExhibeLogo()
+        Dim oLogoSierra As New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
         ' A missing logo or icon is ignored so the form still opens.
         Try
-            PicLogo.Image = Logo.clase_picLogo1c
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
         End Try
         Try
-            Me.Icon = Logo.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
         End Try
     End Sub

@@ -32,21 +32,21 @@ Public Class frmSeg_OpcionesPOL
         sbaPrincipal.Panels(4).Text = modSvrSql
         sbaPrincipal.Panels(5).Text = mLicpc
 
-        Dim Resizer As New claseResizeForm
-        Resizer.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
 
         CenterToScreen()
 
         '---Evalua presencia de logo en la BD y lo carga si lo encuentra---
-        Dim objLogoSierra As New claseLogoSierra
-        objLogoSierra.clase_ExhibeLogo()
+        Dim oLogoSierra As New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
         Try
-            PicLogo.Image = objLogoSierra.clase_picLogo1c
-        Catch expArg As Exception
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
+        Catch ex As Exception
         End Try
         Try
-            Me.Icon = objLogoSierra.clase_icon
-        Catch expArg As Exception
+            Me.Icon = oLogoSierra.clase_icon
+        Catch ex As Exception
         End Try
     End Sub
     Private Sub Cargar_VectorOpciones()

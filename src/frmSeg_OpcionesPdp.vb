@@ -39,20 +39,20 @@ Public Class frmSeg_OpcionesPdp
         sbaPrincipal.Panels(3).Text = modNombreUsuarioAcceso
         sbaPrincipal.Panels(4).Text = modSvrSql
         sbaPrincipal.Panels(5).Text = mLicpc
-        Dim resize As New claseResizeForm
-        resize.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
         CenterToScreen()
 
-        Dim logo As New claseLogoSierra
-        logo.clase_ExhibeLogo()
+        Dim oLogoSierra As New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
         ' A missing logo or icon must not stop the form from opening.
         Try
-            PicLogo.Image = logo.clase_picLogo1c
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
 
         End Try
         Try
-            Me.Icon = logo.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
 
         End Try

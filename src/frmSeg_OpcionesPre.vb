@@ -63,21 +63,21 @@ Public Class frmSeg_OpcionesPre
         sbaPrincipal.Panels().Item(4).Text = modSvrSql
         sbaPrincipal.Panels().Item(5).Text = mLicpc
 
-        Dim resizeform As New claseResizeForm
-        resizeform.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
 
         Me.CenterToScreen()
 
-        Dim logosg As claseLogoSierra
-        logosg = New GalbeNo.claseLogoSierra
-        logosg.clase_ExhibeLogo()
+        Dim oLogoSierra As claseLogoSierra
+        oLogoSierra = New GalbeNo.claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
         ' A missing logo or icon is ignored so the form still opens.
         Try
-            PicLogo.Image = logosg.clase_picLogo1c
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
         End Try
         Try
-            Me.Icon = logosg.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
         End Try
 

@@ -53,21 +53,21 @@ Public Class frmSeg_OpcionesPru
             chkAud.Enabled = False
         End If
 
-        Dim logoRs As New claseResizeForm
-        Call logoRs.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        Call oResizeForm.ResizeForm(Me, mWidht, mHeight)
         Me.CenterToScreen()
 
-        Dim logo As New claseLogoSierra
-        logo.clase_ExhibeLogo()
+        Dim oLogoSierra As New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
 
         Try
-            Me.PicLogo.Image = logo.clase_picLogo1c
+            Me.PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
 
         End Try
 
         Try
-            Me.Icon = logo.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
 
         End Try

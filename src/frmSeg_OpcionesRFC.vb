@@ -36,19 +36,19 @@ Public Class frmSeg_OpcionesRFC
         sbaPrincipal.Panels(5).Text = mLicpc
 
 
-        Dim ResizeForm As New claseResizeForm
-        ResizeForm.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
         Me.CenterToScreen()
 
-        Dim c As New claseLogoSierra
-        c.clase_ExhibeLogo()
+        Dim oLogoSierra As New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
         Try
-            PicLogo.Image = c.clase_picLogo1c
-        Catch exc As Exception
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
+        Catch ex As Exception
         End Try
         Try
-            Me.Icon = c.clase_icon
-        Catch exc As Exception
+            Me.Icon = oLogoSierra.clase_icon
+        Catch ex As Exception
         End Try
 
     End Sub

@@ -49,20 +49,20 @@ Public Class frmSeg_OpcionesSol
 		sbaPrincipal.Panels(4).Text = modSvrSql
 		sbaPrincipal.Panels(5).Text = mLicpc
 
-		Dim oResize As New claseResizeForm
-		oResize.ResizeForm(Me, mWidht, mHeight)
+		Dim oResizeForm As New claseResizeForm
+		oResizeForm.ResizeForm(Me, mWidht, mHeight)
 
 		Me.CenterToScreen()
-		Dim oSierra As New claseLogoSierra
-		Call oSierra.clase_ExhibeLogo()
+		Dim oLogoSierra As New claseLogoSierra
+		Call oLogoSierra.clase_ExhibeLogo()
 		' Logo and icon failures are ignored so the window still opens.
 		Try
-			PicLogo.Image = oSierra.clase_picLogo1c
+			PicLogo.Image = oLogoSierra.clase_picLogo1c
 		Catch ex As Exception
 		End Try
 		Try
-			Me.Icon = oSierra.clase_icon
-		Catch exInner As Exception
+			Me.Icon = oLogoSierra.clase_icon
+		Catch ex As Exception
 		End Try
 
 	End Sub

@@ -36,18 +36,18 @@ Public Class frmSeg_OpcionesVEN
         sbaPrincipal.Panels(4).Text = modSvrSql
         sbaPrincipal.Panels(5).Text = mLicpc
 
-        Dim clase_ResizeForm As New claseResizeForm
-        clase_ResizeForm.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
         Me.CenterToScreen()
 
-        Dim clase_LogoSierra As New claseLogoSierra
-        clase_LogoSierra.clase_ExhibeLogo()
+        Dim oLogoSierra As New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
         Try
-            PicLogo.Image = clase_LogoSierra.clase_picLogo1c
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
         End Try
         Try
-            Me.Icon = clase_LogoSierra.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
         End Try
     End Sub

@@ -45,22 +45,22 @@ Public Class frmSeg_OpcionesVip
         sbaPrincipal.Panels(4).Text = modSvrSql
         sbaPrincipal.Panels(5).Text = mLicpc
 
-        Dim cResize As New claseResizeForm
-        cResize.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
 
         CenterToScreen()
 
-        Dim objLogoSierra As New claseLogoSierra
-        objLogoSierra.clase_ExhibeLogo()
+        Dim oLogoSierra As New claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
 
         Try
-            PicLogo.Image = objLogoSierra.clase_picLogo1c
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
         End Try
 
         ' exhibe icon principal...
         Try
-            Me.Icon = objLogoSierra.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
         End Try
 
