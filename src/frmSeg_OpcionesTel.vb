@@ -64,18 +64,18 @@ Public Class frmSeg_OpcionesTel
         sbaPrincipal.Panels(5).Text = mLicpc
 
         'Exhibe logo marca de agua
-        Dim clase_resize As New GalbeNo.claseResizeForm
-        clase_resize.ResizeForm(Me, mWidht, mHeight)
+        Dim oResizeForm As New GalbeNo.claseResizeForm
+        oResizeForm.ResizeForm(Me, mWidht, mHeight)
         Me.CenterToScreen()
 
-        Dim clase_ExhibeLogo As New GalbeNo.claseLogoSierra
-        clase_ExhibeLogo.clase_ExhibeLogo()
+        Dim oLogoSierra As New GalbeNo.claseLogoSierra
+        oLogoSierra.clase_ExhibeLogo()
         Try
-            PicLogo.Image = clase_ExhibeLogo.clase_picLogo1c
+            PicLogo.Image = oLogoSierra.clase_picLogo1c
         Catch ex As Exception
         End Try
         Try
-            Me.Icon = clase_ExhibeLogo.clase_icon
+            Me.Icon = oLogoSierra.clase_icon
         Catch ex As Exception
         End Try
 
